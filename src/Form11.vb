@@ -1,0 +1,3 @@
+Public Class Form11
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form15
+    Inherits Form
+End Class

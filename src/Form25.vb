@@ -1,0 +1,3 @@
+Public Class Form25
+    Inherits Form
+End Class

@@ -1,0 +1,3 @@
+Public Class Form31
+    Inherits Form
+End Class

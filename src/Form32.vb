@@ -1,0 +1,3 @@
+Public Class Form32
+    Inherits Form
+End Class

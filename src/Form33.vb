@@ -1,0 +1,3 @@
+Public Class Form33
+    Inherits Form
+End Class

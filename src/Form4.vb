@@ -1,0 +1,3 @@
+Public Class Form4
+    Inherits Form
+End Class

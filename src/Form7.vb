@@ -1,0 +1,3 @@
+Public Class Form7
+    Inherits Form
+End Class
