@@ -14,4 +14,16 @@ Public Class StartTests
                    End With
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub ManholeClickOpensForm2AndWritesTheManhole()
+        Ui.Fresh()
+        Ui.Run(Sub()
+                   With gesuidou_ace.My.MyProject.Forms.Form1
+                       Ui.Click(.Dgv1, 1, 0)
+                       Assert.Equal("UTK 100*75-150", CStr(.Dgv1(1, 0).Value))
+                       Assert.Equal("10.00", CStr(.Dgv1(11, 0).Value))
+                   End With
+               End Sub, Ui.Use(Of Form2)(Sub(f) f.ListBox1.SelectedIndex = 0))
+    End Sub
 End Class

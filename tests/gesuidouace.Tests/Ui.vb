@@ -98,6 +98,17 @@ Friend Module Ui
                End Sub
     End Function
 
+    ''' <summary>
+    ''' A left click on a cell of an input grid, as the user makes it: the cell becomes current and
+    ''' Form1's own CellMouseClick handler of that grid runs (dialogs, IttaiCalc, Tabidou, preview).
+    ''' Call it inside Run.
+    ''' </summary>
+    Public Sub Click(grid As DataGridView, col As Integer, row As Integer)
+        grid.CurrentCell = grid(col, row)
+        Dim h = GetType(Form1).GetMethod(grid.Name & "_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        h.Invoke(gesuidou_ace.My.MyProject.Forms.Form1, {grid, New DataGridViewCellMouseEventArgs(col, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
+    End Sub
+
     ''' <summary>The settings file that Form1.DGV2Load reads.</summary>
     Public Function ListFile() As String
         Return IO.Path.Combine(Application.StartupPath, "gridlistdata1.tdb")
