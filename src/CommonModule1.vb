@@ -216,14 +216,14 @@ Module CommonModule1
 
 
     ''' <summary>
-    ''' Each Ongaku sub plays only when Dgv2(17,0) is "1". Playback errors such as a missing file
-    ''' are ignored.
+    ''' Each Ongaku sub plays only when Dgv2(17,0) is "1". The file is read before playing, so a
+    ''' missing file fails here, where it is ignored, and not later on the player's own thread.
     ''' </summary>
     Public Sub Ongaku()
         Dim Ex As Exception
         Try
             If CStr(Form1.Dgv2(17, 0).Value) = "1" Then
-                My.Computer.Audio.Play("c:\windows\media\chimes.wav")
+                My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes("c:\windows\media\chimes.wav"), AudioPlayMode.Background)
             End If
         Catch Ex
         End Try
@@ -232,7 +232,7 @@ Module CommonModule1
         Dim Ex As Exception
         Try
             If CStr(Form1.Dgv2(17, 0).Value) = "1" Then
-                My.Computer.Audio.Play("c:\windows\media\chord.wav")
+                My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes("c:\windows\media\chord.wav"), AudioPlayMode.Background)
             End If
         Catch Ex
         End Try
@@ -241,7 +241,7 @@ Module CommonModule1
         Dim Ex As Exception
         Try
             If CStr(Form1.Dgv2(17, 0).Value) = "1" Then
-                My.Computer.Audio.Play("c:\windows\media\notify.wav")
+                My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes("c:\windows\media\notify.wav"), AudioPlayMode.Background)
             End If
         Catch Ex
         End Try
@@ -250,7 +250,7 @@ Module CommonModule1
         Dim Ex As Exception
         Try
             If CStr(Form1.Dgv2(17, 0).Value) = "1" Then
-                My.Computer.Audio.Play("c:\windows\media\tada.wav")
+                My.Computer.Audio.Play(My.Computer.FileSystem.ReadAllBytes("c:\windows\media\tada.wav"), AudioPlayMode.Background)
             End If
         Catch Ex
         End Try

@@ -13,6 +13,7 @@ Friend Module Ui
     Private ReadOnly uiThread As Thread = StartThread()
     Private ReadOnly replies As New Queue(Of Action(Of Form))
     Private ReadOnly seen As New List(Of Form)
+    Private ReadOnly trace As New List(Of String)
     Private ReadOnly unexpected As New List(Of String)
     Private ticker As System.Windows.Forms.Timer
     Private started As Boolean
@@ -34,7 +35,7 @@ Friend Module Ui
         Dim done As New ManualResetEvent(False)
         work.Add(Sub()
                      Try
-                         replies.Clear() : seen.Clear() : unexpected.Clear()
+                         replies.Clear() : seen.Clear() : trace.Clear() : unexpected.Clear()
                          For Each a In answers : replies.Enqueue(a) : Next
                          If ticker Is Nothing Then
                              ticker = New System.Windows.Forms.Timer With {.Interval = 40}
@@ -50,7 +51,7 @@ Friend Module Ui
                          done.Set()
                      End Try
                  End Sub)
-        If Not done.WaitOne(120000) Then Throw New TimeoutException("UI thread did not finish")
+        If Not done.WaitOne(30000) Then Throw New TimeoutException("UI thread did not finish; dialogs: " & String.Join(" | ", trace))
         If err IsNot Nothing Then Throw New Exception(err.ToString(), err)
         If unexpected.Count > 0 Then Throw New Exception("unexpected dialog: " & String.Join(" | ", unexpected))
         If replies.Count > 0 Then Throw New Exception(replies.Count & " expected dialog(s) never opened")
@@ -58,13 +59,26 @@ Friend Module Ui
 
     Private Sub Answer(sender As Object, e As EventArgs)
         Dim top As Form = Nothing
+        ' A file dialog shows the same form again on its next call.
+        seen.RemoveAll(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then top = f
         Next
         If top Is Nothing Then Exit Sub
         seen.Add(top)
+        trace.Add(top.GetType().Name & " " & Message(top))
         If replies.Count > 0 Then
-            replies.Dequeue()(top)
+            ' Posted, not run inside this tick: Mono fires no tick while one runs, and a reply may
+            ' open the next dialog.
+            Dim answerIt = replies.Dequeue()
+            top.BeginInvoke(New MethodInvoker(Sub()
+                                                  Try
+                                                      answerIt(top)
+                                                  Catch ex As Exception
+                                                      unexpected.Add(ex.Message)
+                                                      top.Close()
+                                                  End Try
+                                              End Sub))
         Else
             unexpected.Add(Caption(top) & ": " & Message(top))
             top.DialogResult = DialogResult.Cancel
@@ -108,6 +122,28 @@ Friend Module Ui
         Dim h = GetType(Form1).GetMethod(grid.Name & "_CellMouseClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
         h.Invoke(gesuidou_ace.My.MyProject.Forms.Form1, {grid, New DataGridViewCellMouseEventArgs(col, row, 5, 5, New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0))})
     End Sub
+
+    ''' <summary>
+    ''' A reply to a Save or Open file dialog (Mono's dialog form): types the full path into the
+    ''' file name box and presses Save/Open. The name the program proposed goes to log.
+    ''' </summary>
+    Public Function FileAs(path As String, Optional log As List(Of String) = Nothing) As Action(Of Form)
+        Return Sub(f)
+                   Dim all = Flatten(f)
+                   Dim box = all.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown AndAlso c.GetType() Is GetType(ComboBox))
+                   If log IsNot Nothing Then log.Add(box.Text)
+                   box.Text = path
+                   all.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
+               End Sub
+    End Function
+
+    Private Function Flatten(c As Control) As List(Of Control)
+        Dim l As New List(Of Control) From {c}
+        For Each ch As Control In c.Controls
+            l.AddRange(Flatten(ch))
+        Next
+        Return l
+    End Function
 
     ''' <summary>The settings file that Form1.DGV2Load reads.</summary>
     Public Function ListFile() As String
