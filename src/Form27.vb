@@ -7,8 +7,9 @@ Public Class Form27
         Me.Close()
     End Sub
 
-    ' どの閉じ方でも試用版はここで終了する。
+    ' どの閉じ方でも試用版はここで終了する。Form1 はこの画面が閉じ終わってから閉じる
+    ' (モーダル画面の表示中は Form1 が閉じられない環境がある)。
     Private Sub Form27_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Tyokuow()
+        Form1.BeginInvoke(New MethodInvoker(AddressOf Tyokuow))
     End Sub
 End Class

@@ -59,13 +59,12 @@ Friend Module Ui
 
     Private Sub Answer(sender As Object, e As EventArgs)
         Dim top As Form = Nothing
-        ' A file dialog shows the same form again on its next call.
-        seen.RemoveAll(Function(f) Not f.Visible)
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If f.Modal AndAlso f.Visible AndAlso Not seen.Contains(f) Then top = f
         Next
         If top Is Nothing Then Exit Sub
         seen.Add(top)
+        AddHandler top.VisibleChanged, AddressOf Forget
         trace.Add(top.GetType().Name & " " & Message(top))
         If replies.Count > 0 Then
             ' Posted, not run inside this tick: Mono fires no tick while one runs, and a reply may
@@ -83,6 +82,15 @@ Friend Module Ui
             unexpected.Add(Caption(top) & ": " & Message(top))
             top.DialogResult = DialogResult.Cancel
             top.Close()
+        End If
+    End Sub
+
+    ''' <summary>A form shown again (a file dialog on its next call) is a new dialog.</summary>
+    Private Sub Forget(sender As Object, e As EventArgs)
+        Dim f = DirectCast(sender, Form)
+        If Not f.Visible Then
+            seen.Remove(f)
+            RemoveHandler f.VisibleChanged, AddressOf Forget
         End If
     End Sub
 
