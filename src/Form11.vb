@@ -2,13 +2,14 @@ Public Class Form11
 
     Private Sub Form11_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim i As Integer = 0
+        Dim n As Single
         Try
             ListBox1.Items.Clear()
             With Form1
-                ' One item per Dgv2 row up to RowCount - 2, "" when empty, so the list index is the
-                ' Dgv2 row.
+                ' One item per Dgv2 row up to RowCount - 2, "" when empty or without a numeric pipe
+                ' size (column 12, which IttaiCalc needs), so the list index is the Dgv2 row.
                 For i = 0 To .Dgv2.RowCount - 2
-                    If CStr(.Dgv2(10, i).Value) = "" Then
+                    If CStr(.Dgv2(10, i).Value) = "" Or Not Single.TryParse(.Dgv2(12, i).Value, n) Then
                         ListBox1.Items.Add("")
                     Else
                         ListBox1.Items.Add(.Dgv2(10, i).Value)
