@@ -99,15 +99,13 @@ Public Class CellDialogTests
         Try
             Ui.Run(Sub()
                        For c = 0 To 4 : F1.Dgv2(10 + c, 5).Value = pipe(c) : Next
-                       F1.Dgv2(10, 6).Value = ""
                        Ui.Click(F1.Dgv1, 15, 1)
                        Ui.Click(F1.Dgv1, 15, 1)
                        For c = 0 To 4 : Assert.Equal(pipe(c), CStr(F1.Dgv1(15 + c, 1).Value)) : Next
-                   End Sub, Pick(Of Form11)(5), Pick(Of Form11)(6), Ok(log))
+                   End Sub, Pick(Of Form11)(5), Pick(Of Form11)(6), Ok(log)) ' row 6 holds "-": no pipe size
         Finally
             Ui.Run(Sub()
                        For c = 10 To 14 : F1.Dgv2(c, 5).Value = "-" : Next
-                       F1.Dgv2(10, 6).Value = "-"
                    End Sub)
         End Try
         Assert.Equal({"管種:" & Hissu}, log)
