@@ -35,7 +35,7 @@ Partial Class Form33
         Me.ListBox1.ItemHeight = 15
         Me.ListBox1.Location = New System.Drawing.Point(12, 12)
         Me.ListBox1.Name = "ListBox1"
-        Me.ListBox1.Size = New System.Drawing.Size(80, 94)
+        Me.ListBox1.Size = New System.Drawing.Size(80, 109)
         Me.ListBox1.TabIndex = 0
         '
         'Label1
@@ -51,7 +51,7 @@ Partial Class Form33
         'Button1
         '
         Me.Button1.DialogResult = System.Windows.Forms.DialogResult.Cancel
-        Me.Button1.Location = New System.Drawing.Point(12, 120)
+        Me.Button1.Location = New System.Drawing.Point(12, 132)
         Me.Button1.Name = "Button1"
         Me.Button1.Size = New System.Drawing.Size(75, 23)
         Me.Button1.TabIndex = 1
@@ -63,7 +63,7 @@ Partial Class Form33
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.CancelButton = Me.Button1
-        Me.ClientSize = New System.Drawing.Size(310, 158)
+        Me.ClientSize = New System.Drawing.Size(310, 185)
         Me.ControlBox = False
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Label1)

@@ -35,7 +35,7 @@ Partial Class Form36
         Me.Label1.Name = "Label1"
         Me.Label1.Size = New System.Drawing.Size(400, 40)
         Me.Label1.TabIndex = 0
-        Me.Label1.Text = "Gesuidou Ace Jw 試用版"
+        Me.Label1.Text = "試用版"
         Me.Label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Label2
@@ -74,7 +74,7 @@ Partial Class Form36
         Me.Name = "Form36"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "下水道エースJw 試用版"
+        Me.Text = "試用版"
         Me.ResumeLayout(False)
 
     End Sub
