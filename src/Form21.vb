@@ -24,9 +24,4 @@ Public Class Form21
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Me.Close()
     End Sub
-
-    ' 閉じたら持ち主の画面から外す。Mono では外さないと、後のファイナライザーが破棄済みの持ち主に触れて落ちる。
-    Private Sub Form21_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        Owner = Nothing
-    End Sub
 End Class
