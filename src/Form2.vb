@@ -211,6 +211,8 @@ Public Class Form2
             Chokusetsu.Location = New Point(300, 200)
             ' This is modal. When Form15 closes, this dialog closes too.
             Chokusetsu.ShowDialog()
+            ' Disposed while this dialog, its owner, is still alive (Mono's finalizer would reach a finalized owner).
+            Chokusetsu.Dispose()
         Catch ex As Exception
             MessageBox.Show(era & "F2")
 

@@ -109,6 +109,8 @@ Public Class Form23
         frm.StartPosition = FormStartPosition.Manual
         frm.Location = New Point(200, 400)
         frm.ShowDialog()
+        ' Disposed while this dialog, its owner, is still alive (Mono's finalizer would reach a finalized owner).
+        frm.Dispose()
         ' This dialog closes once Form24 returns, whatever its result.
         Me.Close()
     End Sub

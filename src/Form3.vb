@@ -66,6 +66,8 @@ Public Class Form3
             f14.Location = New Point(410, 251)
             ' Runs modally, so this form closes only after Form14 returns, whatever its result.
             f14.ShowDialog()
+            ' Disposed while this dialog, its owner, is still alive (Mono's finalizer would reach a finalized owner).
+            f14.Dispose()
         Catch ex As Exception
             MessageBox.Show(era & "F3")
         End Try
@@ -80,6 +82,8 @@ Public Class Form3
             f21.StartPosition = FormStartPosition.Manual
             f21.Location = New Point(410, 439)
             f21.ShowDialog()
+            ' Disposed while this dialog, its owner, is still alive (Mono's finalizer would reach a finalized owner).
+            f21.Dispose()
         Catch ex As Exception
             MessageBox.Show(era & "F3")
         End Try

@@ -129,6 +129,8 @@ Public Class Form30
         ' Only the east-west choice is saved after Form31 returns; this dialog then closes, so
         ' Button1's scale write does not run.
         Form31.ShowDialog()
+        ' Disposed while this dialog, its owner, is still alive (Mono's finalizer would reach a finalized owner).
+        Form31.Dispose()
         With Form1
             If RadioButton5.Checked = True Then
                 .Dgv2(17, 61).Value = "1" '西→東
