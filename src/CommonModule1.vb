@@ -49,6 +49,22 @@ Module CommonModule1
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Fills a pick list from Dgv2 column c: one item per row up to RowCount - 2, "" when the cell
+    ''' is not a number from min up to, but not including, max, so the list index is the Dgv2 row.
+    ''' </summary>
+    Public Sub SujiRisuto(lb As ListBox, c As Integer, min As Single, max As Single)
+        Dim n As Single
+        lb.Items.Clear()
+        For k As Integer = 0 To Form1.Dgv2.RowCount - 2
+            If Single.TryParse(Form1.Dgv2(c, k).Value, n) AndAlso n >= min And n < max Then
+                lb.Items.Add(Form1.Dgv2(c, k).Value)
+            Else
+                lb.Items.Add("")
+            End If
+        Next
+    End Sub
+
     Public Sub Dgv1StatData()
         'リストの管渠桝スタートデータセット
         Dim Ex As Exception

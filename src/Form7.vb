@@ -1,23 +1,8 @@
 Public Class Form7
 
     Private Sub Form7_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Dim i As Integer = 0
-        Dim n As Single
         Try
-            ListBox1.Items.Clear()
-            With Form1
-                ' One item per Dgv2 row up to RowCount - 2, "" when not a number from 3 up to, but
-                ' not including, 15, so the list index is the Dgv2 row.
-                For i = 0 To .Dgv2.RowCount - 2
-                    If Single.TryParse(.Dgv2(7, i).Value, n) = False Then
-                        ListBox1.Items.Add("")
-                    ElseIf n >= 3 And n < 15 Then
-                        ListBox1.Items.Add(.Dgv2(7, i).Value)
-                    Else
-                        ListBox1.Items.Add("")
-                    End If
-                Next
-            End With
+            SujiRisuto(ListBox1, 7, 3, 15)
         Catch ex As Exception
             MessageBox.Show(era & "F7")
         End Try
