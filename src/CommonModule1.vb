@@ -65,6 +65,22 @@ Module CommonModule1
         Next
     End Sub
 
+    ''' <summary>
+    ''' A scale typed into a scale dialog: a number from min to max goes into Dgv1(col, 100) and its
+    ''' toolbar label ("1/" and the value), and True is returned; otherwise a message and False.
+    ''' </summary>
+    Public Function SyukusyakuNyuuryoku(s As String, min As Single, max As Single, col As Integer, label As ToolStripItem, caption As String) As Boolean
+        Dim v As Single
+        If Single.TryParse(s, v) = False OrElse v < min OrElse v > max Then
+            MessageBox.Show(min & " ～ " & max & " の数値を入力してください。", caption)
+            Return False
+        End If
+        owaru = False
+        Form1.Dgv1(col, 100).Value = CStr(v)
+        label.Text = "1/" & CStr(v)
+        Return True
+    End Function
+
     Public Sub Dgv1StatData()
         'リストの管渠桝スタートデータセット
         Dim Ex As Exception

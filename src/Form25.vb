@@ -19,17 +19,8 @@ Public Class Form25
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            Dim v As Single
             ' Out of range: message, nothing stored, the dialog stays open.
-            If Single.TryParse(TextBox1.Text, v) = False OrElse v < 10 OrElse v > 140 Then
-                MessageBox.Show("10 ～ 140 の数値を入力してください。", "縦縮尺")
-                Exit Sub
-            End If
-            owaru = False
-            With Form1
-                .Dgv1(18, 100).Value = CStr(v)
-                .ToolStripLabel3.Text = "1/" & CStr(.Dgv1(18, 100).Value)
-            End With
+            If Not SyukusyakuNyuuryoku(TextBox1.Text, 10, 140, 18, Form1.ToolStripLabel3, "縦縮尺") Then Exit Sub
         Catch ex As Exception
             MessageBox.Show(era & "F25")
         End Try

@@ -2,17 +2,8 @@ Public Class Form31
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            Dim v As Single
             ' Out of range: message, nothing stored, the dialog stays open.
-            If Single.TryParse(TextBox1.Text, v) = False OrElse v < 20 OrElse v > 1000 Then
-                MessageBox.Show("20 ～ 1000 の数値を入力してください。", "平面図 縮尺")
-                Exit Sub
-            End If
-            owaru = False
-            With Form1
-                .Dgv1(17, 100).Value = CStr(v)
-                .ToolStripLabel5.Text = "1/" & CStr(.Dgv1(17, 100).Value)
-            End With
+            If Not SyukusyakuNyuuryoku(TextBox1.Text, 20, 1000, 17, Form1.ToolStripLabel5, "平面図 縮尺") Then Exit Sub
         Catch ex As Exception
             MessageBox.Show(era & "F31")
         End Try
