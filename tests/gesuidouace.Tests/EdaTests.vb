@@ -95,7 +95,7 @@ Public Class EdaTests
     End Sub
 
     <Fact>
-    Public Sub ProjectWithABranchIsSavedAndOpenedAndItsProfileWritten()
+    Public Sub ProjectWithABranchIsSavedAndOpenedAndItsProfileAndPlanWritten()
         Ui.Fresh()
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "eda" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
@@ -115,15 +115,22 @@ Public Class EdaTests
                    Assert.Equal("3.00", CStr(F1.Dgv4(12, 1).Value))
                    Assert.Equal(9.65F, CSng(F1.Dgv4(7, 1).Value), 3)
                    F1.ToolStripButton3.PerformClick()
+                   F1.ToolStripButton7.PerformClick()
                    top = CStr(F1.Dgv4(1, 2).Value)
                End Sub, Ui.Use(Of Form33)(Sub(f) f.ListBox1.SelectedIndex = 1),
                    Ui.FileAs(IO.Path.Combine(dir, "p.wri")), Ui.FileAs(IO.Path.Combine(dir, "p.wri")),
                    Ui.FileAs(IO.Path.Combine(dir, "main.txt"), names), Ui.Reply(DialogResult.OK),
-                   Ui.FileAs(IO.Path.Combine(dir, "eda.txt"), names), Ui.Reply(DialogResult.OK))
+                   Ui.FileAs(IO.Path.Combine(dir, "eda.txt"), names), Ui.Reply(DialogResult.OK),
+                   Ui.FileAs(IO.Path.Combine(dir, "plan.txt"), names), Ui.Reply(DialogResult.OK),
+                   Ui.FileAs(IO.Path.Combine(dir, "planeda.txt"), names), Ui.Reply(DialogResult.OK),
+                   Ui.FileAs(IO.Path.Combine(dir, "values.txt"), names), Ui.Reply(DialogResult.OK))
         Assert.Contains("本線", names(0))
         Assert.Contains("枝線1", names(1))
         Dim eda = IO.File.ReadAllText(IO.Path.Combine(dir, "eda.txt"), Text.Encoding.Default)
         Assert.Contains(top, eda)
+        Assert.Contains("平面 枝線1", names(3))
+        Assert.Contains("本線 & 枝線", names(4))
+        Assert.Contains(top, IO.File.ReadAllText(IO.Path.Combine(dir, "values.txt"), Text.Encoding.Default))
     End Sub
 
     <Fact>
