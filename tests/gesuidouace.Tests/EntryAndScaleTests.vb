@@ -84,77 +84,42 @@ Public Class EntryAndScaleTests
                Ui.Reply(DialogResult.OK, log))
     End Sub
 
+    ''' <summary>A scale dialog's reply: what Load showed, an out-of-range value (refused, the cell kept), then a valid one.</summary>
+    Private Function Scale(Of T As Form)(bad As String, good As String, col As Integer, kept As List(Of String)) As Action(Of Form)
+        Return Ui.Use(Of T)(Sub(f)
+                                Dim box = DirectCast(f.Controls.Find("TextBox1", True)(0), TextBox)
+                                Dim ok = DirectCast(f.Controls.Find("Button1", True)(0), Button)
+                                kept.Add(box.Text)
+                                box.Text = bad
+                                ok.PerformClick()
+                                kept.Add(CStr(F1.Dgv1(col, 100).Value))
+                                box.Text = good
+                                ok.PerformClick()
+                            End Sub)
+    End Function
+
     <Fact>
-    Public Sub Form24StoresHorizontalScale50To1000()
+    Public Sub ScaleDialogsStoreValuesInRangeAndRefuseOthers()
         Ui.Fresh()
-        Dim log As New List(Of String)
-        Dim shown As String = Nothing
+        Dim log As New List(Of String), kept As New List(Of String)
         Ui.Run(Sub()
                    F1.ToolStripButton5.PerformClick()
-                   Assert.Single(log)
-                   Assert.Equal("200", shown)
+                   F1.ToolStripButton6.PerformClick()
+                   F1.ToolStripLabel4.PerformClick()
+                   ' Form25 shows the vertical scale on opening; refused values keep the cells.
+                   Assert.Equal({"", "200", "50", "50", "", "200"}, kept)
+                   Assert.Equal(3, log.Count)
                    Assert.Equal("500", CStr(F1.Dgv1(19, 100).Value))
                    Assert.Equal("1/500", F1.ToolStripLabel2.Text)
-                   Assert.False(owaru)
-               End Sub,
-               Ui.Use(Of Form23)(Sub(f) f.Button3.PerformClick()),
-               Ui.Use(Of Form24)(Sub(f)
-                                    f.TextBox1.Text = "1001"
-                                    f.Button1.PerformClick()
-                                    shown = CStr(F1.Dgv1(19, 100).Value)
-                                    f.TextBox1.Text = "500"
-                                    f.Button1.PerformClick()
-                                End Sub),
-               Ui.Reply(DialogResult.OK, log))
-    End Sub
-
-    <Fact>
-    Public Sub Form25ShowsAndStoresVerticalScale10To140()
-        Ui.Fresh()
-        Dim log As New List(Of String)
-        Dim loaded As String = Nothing, shown As String = Nothing
-        Ui.Run(Sub()
-                   F1.ToolStripButton6.PerformClick()
-                   Assert.Single(log)
-                   Assert.Equal("50", loaded)
-                   Assert.Equal("50", shown)
                    Assert.Equal("100", CStr(F1.Dgv1(18, 100).Value))
                    Assert.Equal("1/100", F1.ToolStripLabel3.Text)
-                   Assert.False(owaru)
-               End Sub,
-               Ui.Use(Of Form25)(Sub(f)
-                                    loaded = f.TextBox1.Text
-                                    f.TextBox1.Text = "141"
-                                    f.Button1.PerformClick()
-                                    shown = CStr(F1.Dgv1(18, 100).Value)
-                                    f.TextBox1.Text = "100"
-                                    f.Button1.PerformClick()
-                                End Sub),
-               Ui.Reply(DialogResult.OK, log))
-    End Sub
-
-    <Fact>
-    Public Sub Form31StoresPlanScale20To1000()
-        Ui.Fresh()
-        Dim log As New List(Of String)
-        Dim shown As String = Nothing
-        Ui.Run(Sub()
-                   F1.ToolStripLabel4.PerformClick()
-                   Assert.Single(log)
-                   Assert.Equal("200", shown)
                    Assert.Equal("20", CStr(F1.Dgv1(17, 100).Value))
                    Assert.Equal("1/20", F1.ToolStripLabel5.Text)
                    Assert.False(owaru)
                End Sub,
-               Ui.Use(Of Form30)(Sub(f) f.Button3.PerformClick()),
-               Ui.Use(Of Form31)(Sub(f)
-                                    f.TextBox1.Text = "19"
-                                    f.Button1.PerformClick()
-                                    shown = CStr(F1.Dgv1(17, 100).Value)
-                                    f.TextBox1.Text = "20"
-                                    f.Button1.PerformClick()
-                                End Sub),
-               Ui.Reply(DialogResult.OK, log))
+               Ui.Use(Of Form23)(Sub(f) f.Button3.PerformClick()), Scale(Of Form24)("1001", "500", 19, kept), Ui.Reply(DialogResult.OK, log),
+               Scale(Of Form25)("141", "100", 18, kept), Ui.Reply(DialogResult.OK, log),
+               Ui.Use(Of Form30)(Sub(f) f.Button3.PerformClick()), Scale(Of Form31)("19", "20", 17, kept), Ui.Reply(DialogResult.OK, log))
     End Sub
 
     ''' <summary>
