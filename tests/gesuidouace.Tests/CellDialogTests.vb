@@ -19,12 +19,9 @@ Public Class CellDialogTests
                End Sub
     End Function
 
-    ''' <summary>
-    ''' Picks a list row of dialog T. The pick is posted, so a message box it shows opens after the
-    ''' harness's reply has returned and can itself be answered.
-    ''' </summary>
+    ''' <summary>Picks a list row of dialog T (the harness posts replies, so a message box the pick shows can be answered).</summary>
     Private Shared Function Pick(Of T As Form)(index As Integer) As Action(Of Form)
-        Return Ui.Use(Of T)(Sub(f) f.BeginInvoke(Sub() DirectCast(f.Controls("ListBox1"), ListBox).SelectedIndex = index))
+        Return Ui.Use(Of T)(Sub(f) DirectCast(f.Controls("ListBox1"), ListBox).SelectedIndex = index)
     End Function
 
     <Fact>
