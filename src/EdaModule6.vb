@@ -89,7 +89,9 @@ Module EdaModule6
 
     ''' <summary>
     ''' On a change to branch tab b, the row of another grid whose column 20 names "枝線b" is the
-    ''' manhole the branch flows into: its columns 0 to 11 become row 0 of the branch.
+    ''' manhole the branch flows into: its columns 0 to 11 become row 0 of the branch, all but the
+    ''' step (column 2), which is the main line's own; IttaiCalc derives row 0's columns 6, 8 and 10
+    ''' from the branch's step.
     ''' </summary>
     Public Sub EdaRink()
         Dim b As Integer = Form1.TabControl1.SelectedIndex
@@ -101,7 +103,7 @@ Module EdaModule6
                 For r = 0 To 99
                     If CStr(Eda(g)(20, r).Value) = "枝線" & b Then
                         For c As Integer = 0 To 11
-                            Eda(b)(c, 0).Value = Eda(g)(c, r).Value
+                            If c <> 2 Then Eda(b)(c, 0).Value = Eda(g)(c, r).Value
                         Next
                         Exit Sub
                     End If
@@ -216,7 +218,9 @@ Module EdaModule6
 
     ''' <summary>
     ''' Copies branch Eda(no) into Dgv9 in reverse, so that it reads like a main line drawn left to
-    ''' right, and sets no = 6. EdamotNo keeps the branch number.
+    ''' right, and sets no = 6. EdamotNo keeps the branch number. A branch row keeps the join-side
+    ''' height in column 7 and the upstream height (7 + step) in column 8, and the profile reads
+    ''' column 7 as the incoming side, so where column 8 is set, 7/8 and 9/10 trade places.
     ''' </summary>
     Public Sub Dgv9Eda6LtoR()
         Dim temp As Single
@@ -238,6 +242,12 @@ Module EdaModule6
                     For c As Integer = 0 To 11
                         .Item(c, k).Value = Eda(EdamotNo)(c, m).Value
                     Next
+                    If Single.TryParse(Eda(EdamotNo)(8, m).Value, temp) Then
+                        For Each c In {7, 9}
+                            .Item(c, k).Value = Eda(EdamotNo)(c + 1, m).Value
+                            .Item(c + 1, k).Value = Eda(EdamotNo)(c, m).Value
+                        Next
+                    End If
                     If k = 0 Then
                         .Item(12, 0).Value = "0.00"
                         .Item(13, 0).Value = "0.00"

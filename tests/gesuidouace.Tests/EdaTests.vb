@@ -28,6 +28,15 @@ Public Class EdaTests
         Ui.Click(F1.Dgv1, 20, 1)
     End Sub
 
+    ''' <summary>The linked branch entered on tab 1, its row 1 picked through Form2.</summary>
+    Private Sub EnteredBranch()
+        LinkedBranch()
+        F1.TabControl1.SelectTab(1)
+        Line(F1.Dgv4, "3.00", "2.00")
+        F1.Dgv4(1, 1).Value = ""
+        Ui.Click(F1.Dgv4, 1, 1)
+    End Sub
+
     <Fact>
     Public Sub LinkingABranchShowsTheJoinManholeOnItsTopRow()
         Ui.Fresh()
@@ -39,7 +48,7 @@ Public Class EdaTests
                    LinkedBranch()
                    Assert.Equal("枝線1", CStr(F1.Dgv1(20, 1).Value))
                    F1.TabControl1.SelectTab(1)
-                   For Each c In {0, 1, 2, 3, 4, 7, 11}
+                   For Each c In {0, 1, 3, 4, 7, 11}
                        Assert.Equal(CStr(F1.Dgv1(c, 1).Value), CStr(F1.Dgv4(c, 0).Value))
                    Next
                    Assert.True(CStr(F1.Dgv4(20, 0).Value) = "")
@@ -52,11 +61,7 @@ Public Class EdaTests
     Public Sub BranchEntryRunsThroughEdaformAndComputesUpstreamHeights()
         Ui.Fresh()
         Ui.Run(Sub()
-                   LinkedBranch()
-                   F1.TabControl1.SelectTab(1)
-                   Line(F1.Dgv4, "3.00", "2.00")
-                   F1.Dgv4(1, 1).Value = ""
-                   Ui.Click(F1.Dgv4, 1, 1)
+                   EnteredBranch()
                    ' right flow: a branch rises upstream from the join manhole (9.59)
                    Assert.Equal(9.65F, CSng(F1.Dgv4(7, 1).Value), 3)
                    Assert.Equal(9.69F, CSng(F1.Dgv4(7, 2).Value), 3)
@@ -92,6 +97,39 @@ Public Class EdaTests
                    Assert.Equal(5.0F, CSng(F1.Dgv9(13, 2).Value))
                    Assert.Null(F1.Dgv9(1, 3).Value)
                End Sub, Ui.Use(Of Form33)(Sub(f) f.ListBox1.SelectedIndex = 1))
+    End Sub
+
+    <Fact>
+    Public Sub BranchStepIsTheBranchsOwnAndReadsUpstreamFirstInDgv9()
+        Ui.Fresh()
+        Ui.Run(Sub()
+                   EnteredBranch()
+                   Assert.Equal("3.0", CStr(F1.Dgv4(2, 1).Value))
+                   Assert.Equal(9.65F, CSng(F1.Dgv4(7, 1).Value), 3)
+                   Assert.Equal(9.68F, CSng(F1.Dgv4(8, 1).Value), 3)
+                   Assert.Equal(9.72F, CSng(F1.Dgv4(7, 2).Value), 3)
+                   ' the main line's step at the join manhole leaves the branch where it was
+                   F1.TabControl1.SelectTab(0)
+                   Ui.Click(F1.Dgv1, 2, 1)
+                   Assert.Equal("5.0", CStr(F1.Dgv1(2, 1).Value))
+                   F1.TabControl1.SelectTab(1)
+                   Assert.True(CStr(F1.Dgv4(2, 0).Value) = "")
+                   Assert.True(CStr(F1.Dgv4(8, 0).Value) = "")
+                   Assert.Equal(9.59F, CSng(F1.Dgv4(7, 0).Value), 3)
+                   Assert.Equal(9.72F, CSng(F1.Dgv4(7, 2).Value), 3)
+                   no = 1
+                   Dgv9Eda6LtoR()
+                   ' the pipe from row 2 (9.72) falls to 9.68, the upstream side of the stepped
+                   ' manhole, which leaves at 9.65 toward the join manhole (9.59)
+                   Assert.Equal(9.72F, CSng(F1.Dgv9(7, 0).Value), 3)
+                   Assert.Equal(9.68F, CSng(F1.Dgv9(7, 1).Value), 3)
+                   Assert.Equal(9.65F, CSng(F1.Dgv9(8, 1).Value), 3)
+                   Assert.Equal(CStr(F1.Dgv4(10, 1).Value), CStr(F1.Dgv9(9, 1).Value))
+                   Assert.Equal(CStr(F1.Dgv4(9, 1).Value), CStr(F1.Dgv9(10, 1).Value))
+                   Assert.Equal(9.59F, CSng(F1.Dgv9(7, 2).Value), 3)
+               End Sub, Ui.Use(Of Form33)(Sub(f) f.ListBox1.SelectedIndex = 1),
+                   Ui.Use(Of Form2)(Sub(f) f.ListBox1.SelectedIndex = 4),
+                   Ui.Use(Of Form5)(Sub(f) f.ListBox1.SelectedIndex = 1))
     End Sub
 
     <Fact>
