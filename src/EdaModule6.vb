@@ -220,7 +220,8 @@ Module EdaModule6
     ''' Copies branch Eda(no) into Dgv9 in reverse, so that it reads like a main line drawn left to
     ''' right, and sets no = 6. EdamotNo keeps the branch number. A branch row keeps the join-side
     ''' height in column 7 and the upstream height (7 + step) in column 8, and the profile reads
-    ''' column 7 as the incoming side, so where column 8 is set, 7/8 and 9/10 trade places.
+    ''' column 7 as the incoming side, so where column 8 is set, 7 and 8 trade places, and 9 and 10
+    ''' likewise where 10 is set (the top row of a branch has no cover upstream of its step).
     ''' </summary>
     Public Sub Dgv9Eda6LtoR()
         Dim temp As Single
@@ -242,12 +243,12 @@ Module EdaModule6
                     For c As Integer = 0 To 11
                         .Item(c, k).Value = Eda(EdamotNo)(c, m).Value
                     Next
-                    If Single.TryParse(Eda(EdamotNo)(8, m).Value, temp) Then
-                        For Each c In {7, 9}
+                    For Each c In {7, 9}
+                        If Single.TryParse(Eda(EdamotNo)(c + 1, m).Value, temp) Then
                             .Item(c, k).Value = Eda(EdamotNo)(c + 1, m).Value
                             .Item(c + 1, k).Value = Eda(EdamotNo)(c, m).Value
-                        Next
-                    End If
+                        End If
+                    Next
                     If k = 0 Then
                         .Item(12, 0).Value = "0.00"
                         .Item(13, 0).Value = "0.00"

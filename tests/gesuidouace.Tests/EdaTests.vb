@@ -127,9 +127,17 @@ Public Class EdaTests
                    Assert.Equal(CStr(F1.Dgv4(10, 1).Value), CStr(F1.Dgv9(9, 1).Value))
                    Assert.Equal(CStr(F1.Dgv4(9, 1).Value), CStr(F1.Dgv9(10, 1).Value))
                    Assert.Equal(9.59F, CSng(F1.Dgv9(7, 2).Value), 3)
+                   ' the stepped manhole as the top of the branch: no cover above its step, and
+                   ' the preview still draws
+                   F1.Dgv4(12, 2).Value = ""
+                   F1.Dgv4(17, 2).Value = ""
+                   Ui.Click(F1.Dgv4, 1, 1)
+                   Assert.Equal(9.68F, CSng(F1.Dgv9(7, 0).Value), 3)
+                   Assert.Equal(CStr(F1.Dgv4(9, 1).Value), CStr(F1.Dgv9(9, 0).Value))
                End Sub, Ui.Use(Of Form33)(Sub(f) f.ListBox1.SelectedIndex = 1),
                    Ui.Use(Of Form2)(Sub(f) f.ListBox1.SelectedIndex = 4),
-                   Ui.Use(Of Form5)(Sub(f) f.ListBox1.SelectedIndex = 1))
+                   Ui.Use(Of Form5)(Sub(f) f.ListBox1.SelectedIndex = 1),
+                   Ui.Use(Of Form2)(Sub(f) f.ListBox1.SelectedIndex = 4))
     End Sub
 
     <Fact>
