@@ -1126,7 +1126,7 @@ Module CommonModule1
                     End If
                 End If
 
-                For r = 1 To Eda(no).RowCount - 98
+                For r = 1 To Eda(no).RowCount - 2
                     If Not Single.TryParse(Eda(no).Item(12, r).Value, tempF) Then
                         Eda(no).Item(7, r).Value = ""
                     Else

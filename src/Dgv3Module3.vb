@@ -1218,7 +1218,7 @@ Module Dgv3Module3
     Public Sub Tuikakyori() '追加距離
         With Form1
             ''　黒図記入部
-            If Single.TryParse(Eda(no)(7, rr - 1).Value, temp) Then
+            If Single.TryParse(Eda(no)(13, rr - 1).Value, temp) Then
                 For i = 1 To 8
                     If CInt(.Dgv2(17, 6).Value) = i Then
                         '　　記入　07

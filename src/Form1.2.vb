@@ -431,6 +431,7 @@ Partial Public Class Form1
             F.StartPosition = FormStartPosition.Manual
             F.Location = New Point(200, 200)
             F.ShowDialog()
+            F.Dispose()
 
         Catch ex As Exception
 
@@ -460,11 +461,12 @@ Partial Public Class Form1
             F.StartPosition = FormStartPosition.Manual
             F.Location = New Point(200, 200)
             F.ShowDialog()
+            F.Dispose()
 
 
-            ' Only tabNo is refreshed in this handler. The Eda(no) check uses whatever value no
-            ' currently holds.
-            If Single.TryParse(Eda(no)(12, 1).Value, temp) = True Then
+            ' Only tabNo is refreshed in this handler, so the check reads the selected grid
+            ' through tabNo; no may still hold 6 from a colour loop.
+            If Single.TryParse(Eda(tabNo)(12, 1).Value, temp) = True Then
                 Form35.Visible = False
                 Form35.Show(Me)
                 Me.Focus()
@@ -499,10 +501,11 @@ Partial Public Class Form1
             F.StartPosition = FormStartPosition.Manual
             F.Location = New Point(200, 200)
             F.ShowDialog()
+            F.Dispose()
 
-            ' Only tabNo is refreshed in this handler. The Eda(no) check uses whatever value no
-            ' currently holds.
-            If Single.TryParse(Eda(no)(12, 1).Value, temp) = True Then
+            ' Only tabNo is refreshed in this handler, so the check reads the selected grid
+            ' through tabNo; no may still hold 6 from a colour loop.
+            If Single.TryParse(Eda(tabNo)(12, 1).Value, temp) = True Then
                 Form35.Visible = False
                 Form35.Show(Me)
                 Me.Focus()
@@ -537,10 +540,11 @@ Partial Public Class Form1
             F.StartPosition = FormStartPosition.Manual
             F.Location = New Point(200, 200)
             F.ShowDialog()
+            F.Dispose()
 
-            ' Only tabNo is refreshed in this handler. The Eda(no) check uses whatever value no
-            ' currently holds.
-            If Single.TryParse(Eda(no)(12, 1).Value, temp) = True Then
+            ' Only tabNo is refreshed in this handler, so the check reads the selected grid
+            ' through tabNo; no may still hold 6 from a colour loop.
+            If Single.TryParse(Eda(tabNo)(12, 1).Value, temp) = True Then
                 Form35.Visible = False
                 Form35.Show(Me)
                 Me.Focus()

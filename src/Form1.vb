@@ -205,8 +205,8 @@ Partial Public Class Form1
             SaveFileDialog2.DefaultExt = "wri"
             If SaveFileDialog2.ShowDialog() = DialogResult.OK Then
                 a = SaveFileDialog2.FileName
-                ' Set before writing, so a later write error still counts as saved when the form
-                ' closes.
+                ' Set before writing; an open or write error below clears it again, so the form
+                ' still warns of unsaved input when it closes.
                 owaru = True
                 Dim aa1 As String
                 Dim a2 As String
@@ -237,6 +237,7 @@ Partial Public Class Form1
                     sww = New StreamWriter(filePath3, False, System.Text.Encoding.Default)
                 Catch ex As Exception
                     MessageBox.Show("保存ファイルオープンエラー: " & ex.Message)
+                    owaru = False
                     Return
                 End Try
                 Try
@@ -294,6 +295,8 @@ Partial Public Class Form1
                     Loop While no <= 5 'tabno
                 Catch ex As Exception
                     MessageBox.Show("保存ファイルエラー: " & ex.Message)
+                    owaru = False
+                    Return
                 Finally
                     sww.Close()
                 End Try

@@ -56,7 +56,8 @@ Public Class Form22
                 Catch ex As Exception
                     MessageBox.Show("保存ファイルオープンエラー: " & ex.Message)
                     ' Returning here also keeps the dialog open, with the name already stored in
-                    ' Dgv1.
+                    ' Dgv1, and the data still counts as unsaved.
+                    owaru = False
                     Exit Sub
                 End Try
 
@@ -113,6 +114,9 @@ Public Class Form22
 
                 Catch ex As Exception
                     MessageBox.Show("保存ファイルエラー: " & ex.Message)
+                    ' Like an open error: no chime, the dialog stays open and the data counts as unsaved.
+                    owaru = False
+                    Exit Sub
                 Finally
                     ' Close runs even after a failed write, so the handle is released but a partly
                     ' written file is left behind.

@@ -67,6 +67,7 @@ Public Class Form23
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Try
+            Dim f As Single
             ' This is cleared before the grid is written, so it is already False even if the write
             ' below throws.
             owaru = False
@@ -85,8 +86,8 @@ Public Class Form23
                     .Dgv1(19, 100).Value = "300"
                     .ToolStripLabel2.Text = "1/" & CStr(.Dgv1(19, 100).Value)
                 Else
-                    ' With no preset checked, OK stores 200 in the grid.
-                    .Dgv1(19, 100).Value = "200"
+                    ' With no preset checked, OK keeps the stored scale; only a missing one becomes 200.
+                    If Single.TryParse(CStr(.Dgv1(19, 100).Value), f) = False Then .Dgv1(19, 100).Value = "200"
                     .ToolStripLabel2.Text = "1/" & CStr(.Dgv1(19, 100).Value)
                 End If
 

@@ -83,6 +83,7 @@ Public Class Form30
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
+            Dim dblNo As Single
             owaru = False
             With Form1
                 If RadioButton1.Checked = True Then
@@ -95,8 +96,8 @@ Public Class Form30
                     .Dgv1(17, 100).Value = "300"
                     .ToolStripLabel5.Text = "1/" & CStr(.Dgv1(17, 100).Value)
                 Else
-                    ' When no scale button is checked, 200 is stored.
-                    .Dgv1(17, 100).Value = "200"
+                    ' When no scale button is checked, the stored scale is kept; only a missing one becomes 200.
+                    If Single.TryParse(CStr(.Dgv1(17, 100).Value), dblNo) = False Then .Dgv1(17, 100).Value = "200"
                     .ToolStripLabel5.Text = "1/" & CStr(.Dgv1(17, 100).Value)
                 End If
                 If RadioButton5.Checked = True Then

@@ -17,13 +17,14 @@ Public Class Form35
     Private Sub Form35_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Dim dans As Single
         Dim startx, motox, moyo, motoyo, ue, we As Single
+        Dim g, g1 As Graphics, font As Font, pen1 As Pen
         Try
             CommonModule1.tabNo = Form1.TabControl1.SelectedIndex
             If CommonModule1.tabNo = 6 Then
                 Exit Sub
             End If
             ' Hides the window when the branch has no numeric length in row 1, column 12.
-            If Single.TryParse(Eda(no)(12, 1).Value, dans) = False Then
+            If Single.TryParse(Eda(CommonModule1.tabNo)(12, 1).Value, dans) = False Then
                 Me.Visible = False
                 Exit Sub
             End If
@@ -41,15 +42,16 @@ Public Class Form35
             Dim GrapWari As Single
             Dim Uetpyop As Single
 
-            Dim font As New Font("ＭＳ ゴシック", 6, FontStyle.Regular)
+            font = New Font("ＭＳ ゴシック", 6, FontStyle.Regular)
             Dim Nom, kame As String
 
             '再描画
             With PictureBox1
+                If .Image IsNot Nothing Then .Image.Dispose()
                 .Image = New Bitmap(.Size.Width, .Size.Height)
                 .SizeMode = PictureBoxSizeMode.Normal
             End With
-            Dim g1 As Graphics = Graphics.FromImage(PictureBox1.Image)
+            g1 = Graphics.FromImage(PictureBox1.Image)
             kame = Strings.Left(Eda(CommonModule1.no)(1, 0).Value, 1)
 
             g1.DrawString(kame, font, Brushes.Black, 6, 71)
@@ -97,12 +99,13 @@ Public Class Form35
             End If
 
 
-            Dim pen1 As New Pen(Color.Red, 1)
+            pen1 = New Pen(Color.Red, 1)
             With PictureBox2
+                If .Image IsNot Nothing Then .Image.Dispose()
                 .Image = New Bitmap(.Size.Width, .Size.Height)
                 .SizeMode = PictureBoxSizeMode.Normal
             End With
-            Dim g As Graphics = Graphics.FromImage(PictureBox2.Image)
+            g = Graphics.FromImage(PictureBox2.Image)
             ' The plan origin is the bitmap centre (600, 400). With PictureBox2 at (-585, -303) it
             ' first sits at (15, 97) in Panel1, and the first segment runs GrapWari px to the
             ' right.
@@ -269,10 +272,14 @@ Public Class Form35
             ' Drawn after all lines so the row 0 label stays on top near the origin.
             g.DrawString(kame, font, Brushes.Black, -7, 4)
 
-            g.Dispose()
-            g1.Dispose()
         Catch ex As Exception
             MessageBox.Show(JwModule2.era & "F35V")
+        Finally
+            ' Released on every way out, the error path included.
+            If g IsNot Nothing Then g.Dispose()
+            If g1 IsNot Nothing Then g1.Dispose()
+            If font IsNot Nothing Then font.Dispose()
+            If pen1 IsNot Nothing Then pen1.Dispose()
         End Try
     End Sub
 

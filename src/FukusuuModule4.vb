@@ -27,6 +27,8 @@ Module FukusuuModule4
             End With
         Catch ex As Exception
             MessageBox.Show(era & "M4")
+            ' A failed split leaves no sheet count, so MaiFuriwake draws no partial sheets.
+            Mai = 0
         End Try
     End Sub
     Public Sub MaiFuriwake()

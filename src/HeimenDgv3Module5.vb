@@ -227,7 +227,7 @@ Module HeimenDgv3Module5
                     Hyou0HikiN01()
                     HyouHikiTenN01()
                     HikiNaikeiN01()
-                    Hikihyou6()
+                    Hikihyou6No1()
                     HikiSen()
                 Else
                     Hyou0HikiN01()

@@ -106,6 +106,9 @@ Public Class EntryAndScaleTests
                    F1.ToolStripButton5.PerformClick()
                    F1.ToolStripButton6.PerformClick()
                    F1.ToolStripLabel4.PerformClick()
+                   ' OK on Form23 and Form30 with no preset chosen keeps the custom scales.
+                   F1.ToolStripButton5.PerformClick()
+                   F1.ToolStripLabel4.PerformClick()
                    ' Form25 shows the vertical scale on opening; refused values keep the cells.
                    Assert.Equal({"", "200", "50", "50", "", "200"}, kept)
                    Assert.Equal(3, log.Count)
@@ -119,7 +122,8 @@ Public Class EntryAndScaleTests
                End Sub,
                Ui.Use(Of Form23)(Sub(f) f.Button3.PerformClick()), Scale(Of Form24)("1001", "500", 19, kept), Ui.Reply(DialogResult.OK, log),
                Scale(Of Form25)("141", "100", 18, kept), Ui.Reply(DialogResult.OK, log),
-               Ui.Use(Of Form30)(Sub(f) f.Button3.PerformClick()), Scale(Of Form31)("19", "20", 17, kept), Ui.Reply(DialogResult.OK, log))
+               Ui.Use(Of Form30)(Sub(f) f.Button3.PerformClick()), Scale(Of Form31)("19", "20", 17, kept), Ui.Reply(DialogResult.OK, log),
+               Ui.Use(Of Form23)(Sub(f) f.Button1.PerformClick()), Ui.Use(Of Form30)(Sub(f) f.Button1.PerformClick()))
     End Sub
 
     ''' <summary>

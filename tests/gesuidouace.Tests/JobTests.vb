@@ -5,15 +5,18 @@ Public Class JobTests
         End Get
     End Property
 
-    ''' <summary>A main line of three manholes on Dgv1 (as EdaTests.Line), computed.</summary>
-    Private Sub MainLine()
-        For r As Integer = 0 To 2
+    ''' <summary>
+    ''' A main line of three manholes on Dgv1 (as EdaTests.Line), computed; a larger last row adds
+    ''' 5 m sections as a project file of more manholes brings them.
+    ''' </summary>
+    Private Sub MainLine(Optional last As Integer = 2)
+        For r As Integer = 0 To last
             F1.Dgv1(1, r).Value = F1.Dgv2(1, r).Value
             F1.Dgv1(11, r).Value = "10.00"
+            If r > 0 Then F1.Dgv1(12, r).Value = "5.00"
         Next
-        F1.Dgv1(12, 1).Value = "5.00"
         F1.Dgv1(12, 2).Value = "4.00"
-        For r As Integer = 1 To 2
+        For r As Integer = 1 To last
             F1.Dgv1(14, r).Value = "2.0"
             For c As Integer = 15 To 19
                 F1.Dgv1(c, r).Value = F1.Dgv2(c - 5, 0).Value
@@ -134,6 +137,17 @@ Public Class JobTests
         For Each m In masu
             Assert.Contains(m, moji)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub AnOpenedLineLongerThanThreeManholesIsComputedToItsEnd()
+        Ui.Fresh()
+        Ui.Run(Sub()
+                   MainLine(5)
+                   Assert.Equal(9.21F, CSng(F1.Dgv1(7, 5).Value), 3)
+                   Assert.Equal(24.0F, CSng(F1.Dgv1(13, 5).Value), 3)
+                   Assert.Equal(79.0F, CSng(F1.Dgv1(5, 5).Value), 1)
+               End Sub)
     End Sub
 
     <Fact>

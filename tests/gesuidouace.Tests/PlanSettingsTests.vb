@@ -26,10 +26,12 @@ Public Class PlanSettingsTests
         Dim dir = IO.Path.Combine(IO.Path.GetTempPath(), "plan" & Guid.NewGuid().ToString("N"))
         IO.Directory.CreateDirectory(dir)
         Dim sen = IO.Path.Combine(dir, "sen.txt")
+        Dim depth As String = ""
         Try
             Ui.Run(Sub()
                        k = Keep()
-                       ' A public manhole and two ordinary ones, 10 m apart.
+                       ' A public manhole, with a step, and two ordinary ones, 10 m apart.
+                       F.Dgv1(2, 0).Value = "3.0"
                        For Each p In {({0, 13}), ({1, 7}), ({2, 8})}
                            F.Dgv1(1, p(0)).Value = F.Dgv2(1, p(1)).Value
                            F.Dgv1(11, p(0)).Value = "10.00"
@@ -48,6 +50,10 @@ Public Class PlanSettingsTests
                        Assert.Equal("5", CStr(F.Dgv2(17, 79).Value))
                        Assert.Equal("3", CStr(F.Dgv2(17, 91).Value))
                        F.ToolStripButton7.PerformClick()
+                       ' the inner-size table layout gives the first manhole's step depth its own row
+                       F.Dgv2(17, 96).Value = "2"
+                       depth = Format(CSng(F.Dgv1(6, 0).Value), "##0.0")
+                       F.ToolStripButton7.PerformClick()
                    End Sub,
                    Ui.Use(Of Form32)(Sub(f32)
                                          f32.ComboBox12.SelectedIndex = 4
@@ -55,7 +61,11 @@ Public Class PlanSettingsTests
                                          f32.Button1.PerformClick()
                                      End Sub),
                    Ui.FileAs(sen), Ui.Reply(DialogResult.OK),
-                   Ui.FileAs(IO.Path.Combine(dir, "moji.txt")), Ui.Reply(DialogResult.OK))
+                   Ui.FileAs(IO.Path.Combine(dir, "moji.txt")), Ui.Reply(DialogResult.OK),
+                   Ui.FileAs(IO.Path.Combine(dir, "sen2.txt")), Ui.Reply(DialogResult.OK),
+                   Ui.FileAs(IO.Path.Combine(dir, "moji2.txt")), Ui.Reply(DialogResult.OK))
+            Assert.Equal("34.0", depth)
+            Assert.Contains("ch 2700 -400 """ & depth, IO.File.ReadAllText(IO.Path.Combine(dir, "moji2.txt"), Text.Encoding.Default))
             Dim lines = IO.File.ReadAllLines(sen, Text.Encoding.Default)
             Assert.Equal("lg3", lines(0))
             ' The public manhole keeps its own colour 2; the two ordinary ones are drawn in colour 5,

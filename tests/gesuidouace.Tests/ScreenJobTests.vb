@@ -127,6 +127,10 @@ Public Class ScreenJobTests
                    F1.TabControl1.SelectTab(6)
                    Assert.False(pv.Visible)
                    F1.TabControl1.SelectTab(0)
-               End Sub, Ui.Use(Of Form29)(Sub(f) f.ListBox1.SelectedIndex = 0))
+                   ' the colour loop leaves no at 6: a scale dialog still keeps the main line's preview
+                   F1.ホワイトホワイトスモークToolStripMenuItem.PerformClick()
+                   F1.ToolStripButton6.PerformClick()
+                   Assert.True(pv.Visible)
+               End Sub, Ui.Use(Of Form29)(Sub(f) f.ListBox1.SelectedIndex = 0), Ui.Use(Of Form25)(Sub(f) f.Button1.PerformClick()))
     End Sub
 End Class
