@@ -17,7 +17,7 @@ Public Class Form35
     Private Sub Form35_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Dim dans As Single
         Dim startx, motox, moyo, motoyo, ue, we As Single
-        Dim g, g1 As Graphics, font As Font, pen1 As Pen
+        Dim g As Graphics = Nothing, g1 As Graphics = Nothing, font As Font = Nothing, pen1 As Pen = Nothing
         Try
             CommonModule1.tabNo = Form1.TabControl1.SelectedIndex
             If CommonModule1.tabNo = 6 Then
