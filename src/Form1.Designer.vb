@@ -952,10 +952,10 @@ Partial Class Form1
         Me.Column8.Resizable = System.Windows.Forms.DataGridViewTriState.[False]
         Me.Column8.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.Column8.ToolTipText = "【 土 被 り m 】  区間距離入力で自動表示。"
-        InitializeComponentPart2()
-        InitializeComponentPart3()
-        InitializeComponentPart4()
-        InitializeComponentPart5()
+        InitializeDgv4Dgv5()
+        InitializeDgv6Dgv7()
+        InitializeDgv8Dgv2Dgv9()
+        InitializeDgv3AndLayout()
     End Sub
 
 End Class

@@ -1,7 +1,7 @@
 Partial Class Form1
     Inherits System.Windows.Forms.Form
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeDgv8Dgv2Dgv9()
         Dim DataGridViewCellStyle100 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle101 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle102 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle

@@ -5,7 +5,7 @@ Partial Class Form1
     'Windows フォーム デザイナーを使用して変更できます。  
     'コード エディターを使って変更しないでください。
     <System.Diagnostics.DebuggerStepThrough()>
-    Private Sub InitializeComponentPart3()
+    Private Sub InitializeDgv6Dgv7()
         Dim DataGridViewCellStyle273 As DataGridViewCellStyle = New DataGridViewCellStyle()
         Dim DataGridViewCellStyle274 As DataGridViewCellStyle = New DataGridViewCellStyle()
         Dim DataGridViewCellStyle275 As DataGridViewCellStyle = New DataGridViewCellStyle()
