@@ -89,7 +89,7 @@ Tankyorireki:
             End If
             ' If everything fits, one sheet is drawn (Mai = 0). Otherwise the sheet split runs
             ' only when Form28 returns OK.
-            If CType(ToMm, Single) <= CType(Dgv2(17, 44).Value, Single) * YokoBai Then
+            If ToMm <= CType(Dgv2(17, 44).Value, Single) * YokoBai Then
                 Mai = 0
                 Dgv3RowsClear()
                 KihonSen()

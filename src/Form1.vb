@@ -133,11 +133,10 @@ Partial Public Class Form1
             sw = New StreamWriter(myFile, False, System.Text.Encoding.Default)
             r = 0
             Do While r < 301
-                Dim temp2 As String = CStr(Dgv2(0, r).Value) & "," & CStr(Dgv2(1, r).Value) & "," & CStr(Dgv2(2, r).Value) & "," & CStr(Dgv2(3, r).Value) & "," & CStr(Dgv2(4, r).Value) & "," & CStr(Dgv2(5, r).Value) & "," & CStr(Dgv2(6, r).Value) & "," &
+                sw.WriteLine(CStr(Dgv2(0, r).Value) & "," & CStr(Dgv2(1, r).Value) & "," & CStr(Dgv2(2, r).Value) & "," & CStr(Dgv2(3, r).Value) & "," & CStr(Dgv2(4, r).Value) & "," & CStr(Dgv2(5, r).Value) & "," & CStr(Dgv2(6, r).Value) & "," &
                 CStr(Dgv2(7, r).Value) & "," & CStr(Dgv2(8, r).Value) & "," & CStr(Dgv2(9, r).Value) & "," & CStr(Dgv2(10, r).Value) & "," & CStr(Dgv2(11, r).Value) & "," & CStr(Dgv2(12, r).Value) & "," & CStr(Dgv2(13, r).Value) & "," &
-                CStr(Dgv2(14, r).Value) & "," & CStr(Dgv2(15, r).Value) & "," & CStr(Dgv2(16, r).Value) & "," & CStr(Dgv2(17, r).Value)
+                CStr(Dgv2(14, r).Value) & "," & CStr(Dgv2(15, r).Value) & "," & CStr(Dgv2(16, r).Value) & "," & CStr(Dgv2(17, r).Value))
 
-                sw.WriteLine(temp2)
                 r += 1
             Loop
         Catch ex As Exception
@@ -156,9 +155,9 @@ Partial Public Class Form1
     ''' the user must confirm before it is replaced. owaru is set only on the confirmed path.
     ''' </summary>
     Private Sub OkyakudataLoad() 'お客様データを開く
-        Dim dgvCount As Single
+        Dim sKyori As Single
 
-        If Single.TryParse(CStr(Dgv1(12, 1).Value), dgvCount) = False Then
+        If Single.TryParse(CStr(Dgv1(12, 1).Value), sKyori) = False Then
             TabControl1.SelectTab(0)
             DataLoad() 'お客様data 開く
         Else
@@ -198,39 +197,15 @@ Partial Public Class Form1
             ' KoushinTab runs before the default file name is read from Dgv1(20, 100).
             KoushinTab()
             inte = CStr(Dgv1(20, 100).Value)
-            Dim a As String
-
             SaveFileDialog2.FileName = inte
             SaveFileDialog2.Filter = "テキスト(*.wri)|*.wri"
             SaveFileDialog2.DefaultExt = "wri"
             If SaveFileDialog2.ShowDialog() = DialogResult.OK Then
-                a = SaveFileDialog2.FileName
                 ' Set before writing; an open or write error below clears it again, so the form
                 ' still warns of unsaved input when it closes.
                 owaru = True
-                Dim aa1 As String
-                Dim a2 As String
-                Dim a3 As String
-                Dim a4 As String
-                Dim a5 As String
-                Dim a6 As String
-                Dim a7 As String
-                Dim a8 As String
-                Dim a9 As String
-                Dim aA As String
-                Dim aB As String
-                Dim aC As String
-                Dim aD As String
-                Dim aE As String
-                Dim aF As String
-                Dim aG As String
-                Dim aH As String
-                Dim aJ As String
-                Dim aK As String
-                Dim aL As String
-                Dim aM As String
                 'テキストファイルを上書きモードで開く
-                filePath3 = a
+                filePath3 = SaveFileDialog2.FileName
                 ' On an open failure this returns early, which guarantees sww is not Nothing in
                 ' the Finally below.
                 Try
@@ -248,48 +223,27 @@ Partial Public Class Form1
                     Do
                         'テキストファイルに書き込む
                         For r = 0 To 100
-                            aa1 = CStr(Eda(no)(0, r).Value)
-                            sww.WriteLine("[番号]" & aa1)
-                            a2 = CStr(Eda(no)(1, r).Value)
-                            sww.WriteLine("[桝種]" & a2)
-                            a3 = CStr(Eda(no)(2, r).Value)
-                            sww.WriteLine("[桝段]" & a3)
-                            a4 = CStr(Eda(no)(3, r).Value)
-                            sww.WriteLine("[桝角]" & a4)
-                            a5 = CStr(Eda(no)(4, r).Value)
-                            sww.WriteLine("[桝向]" & a5)
-                            a6 = CStr(Eda(no)(5, r).Value)
-                            sww.WriteLine("[管底]" & a6)
-                            a7 = CStr(Eda(no)(6, r).Value)
-                            sww.WriteLine("[管差]" & a7)
-                            a8 = CStr(Eda(no)(7, r).Value)
-                            sww.WriteLine("[管高]" & a8)
-                            a9 = CStr(Eda(no)(8, r).Value)
-                            sww.WriteLine("[差高]" & a9)
-                            aA = CStr(Eda(no)(9, r).Value)
-                            sww.WriteLine("[土被]" & aA)
-                            aB = CStr(Eda(no)(10, r).Value)
-                            sww.WriteLine("[土差]" & aB)
-                            aC = CStr(Eda(no)(11, r).Value)
-                            sww.WriteLine("[地盤]" & aC)
-                            aD = CStr(Eda(no)(12, r).Value)
-                            sww.WriteLine("[距離]" & aD)
-                            aE = CStr(Eda(no)(13, r).Value)
-                            sww.WriteLine("[追加]" & aE)
-                            aF = CStr(Eda(no)(14, r).Value)
-                            sww.WriteLine("[勾配]" & aF)
-                            aG = CStr(Eda(no)(15, r).Value)
-                            sww.WriteLine("[管種]" & aG)
-                            aH = CStr(Eda(no)(16, r).Value)
-                            sww.WriteLine("[呼径]" & aH)
-                            aJ = CStr(Eda(no)(17, r).Value)
-                            sww.WriteLine("[管値]" & aJ)
-                            aK = CStr(Eda(no)(18, r).Value)
-                            sww.WriteLine("[線色]" & aK)
-                            aL = CStr(Eda(no)(19, r).Value)
-                            sww.WriteLine("[線種]" & aL)
-                            aM = CStr(Eda(no)(20, r).Value)
-                            sww.WriteLine("[備考]" & aM)
+                            sww.WriteLine("[番号]" & CStr(Eda(no)(0, r).Value))
+                            sww.WriteLine("[桝種]" & CStr(Eda(no)(1, r).Value))
+                            sww.WriteLine("[桝段]" & CStr(Eda(no)(2, r).Value))
+                            sww.WriteLine("[桝角]" & CStr(Eda(no)(3, r).Value))
+                            sww.WriteLine("[桝向]" & CStr(Eda(no)(4, r).Value))
+                            sww.WriteLine("[管底]" & CStr(Eda(no)(5, r).Value))
+                            sww.WriteLine("[管差]" & CStr(Eda(no)(6, r).Value))
+                            sww.WriteLine("[管高]" & CStr(Eda(no)(7, r).Value))
+                            sww.WriteLine("[差高]" & CStr(Eda(no)(8, r).Value))
+                            sww.WriteLine("[土被]" & CStr(Eda(no)(9, r).Value))
+                            sww.WriteLine("[土差]" & CStr(Eda(no)(10, r).Value))
+                            sww.WriteLine("[地盤]" & CStr(Eda(no)(11, r).Value))
+                            sww.WriteLine("[距離]" & CStr(Eda(no)(12, r).Value))
+                            sww.WriteLine("[追加]" & CStr(Eda(no)(13, r).Value))
+                            sww.WriteLine("[勾配]" & CStr(Eda(no)(14, r).Value))
+                            sww.WriteLine("[管種]" & CStr(Eda(no)(15, r).Value))
+                            sww.WriteLine("[呼径]" & CStr(Eda(no)(16, r).Value))
+                            sww.WriteLine("[管値]" & CStr(Eda(no)(17, r).Value))
+                            sww.WriteLine("[線色]" & CStr(Eda(no)(18, r).Value))
+                            sww.WriteLine("[線種]" & CStr(Eda(no)(19, r).Value))
+                            sww.WriteLine("[備考]" & CStr(Eda(no)(20, r).Value))
                         Next
                         no += 1
                     Loop While no <= 5 'tabno
@@ -592,32 +546,32 @@ Partial Public Class Form1
     ''' trueCalc is cleared right after one IttaiCalc, so each flagged edit triggers exactly one
     ''' recalculation. The same pattern repeats for each input grid below.
     ''' </summary>
-    Private Sub Dgv1_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv1.CellValidating
+    Private Sub Dgv1_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv1.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
 
-    Private Sub Dgv4_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv4.CellValidating
+    Private Sub Dgv4_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv4.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
 
-    Private Sub Dgv5_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv5.CellValidating
+    Private Sub Dgv5_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv5.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
 
-    Private Sub Dgv6_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv6.CellValidating
+    Private Sub Dgv6_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv6.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
 
-    Private Sub Dgv7_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv7.CellValidating
+    Private Sub Dgv7_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv7.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
 
-    Private Sub Dgv8_CellValidated(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv8.CellValidating
+    Private Sub Dgv8_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles Dgv8.CellValidating
         If trueCalc Then IttaiCalc()
         trueCalc = False
     End Sub
