@@ -196,8 +196,8 @@ Partial Public Class Form1
         Else
             ' KoushinTab runs before the default file name is read from Dgv1(20, 100).
             KoushinTab()
-            inte = CStr(Dgv1(20, 100).Value)
-            SaveFileDialog2.FileName = inte
+            projectName = CStr(Dgv1(20, 100).Value)
+            SaveFileDialog2.FileName = projectName
             SaveFileDialog2.Filter = "テキスト(*.wri)|*.wri"
             SaveFileDialog2.DefaultExt = "wri"
             If SaveFileDialog2.ShowDialog() = DialogResult.OK Then

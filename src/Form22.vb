@@ -32,8 +32,8 @@ Public Class Form22
                 .ToolStripLabel1.Text = .Dgv1(20, 100).Value
                 owaru = False
                 EdaModule6.KoushinTab()
-                inte = .Dgv1(20, 100).Value
-                SaveFileDialog1.FileName = inte
+                projectName = .Dgv1(20, 100).Value
+                SaveFileDialog1.FileName = projectName
                 SaveFileDialog1.Filter = "テキスト(*.wri)|*.wri"
                 SaveFileDialog1.DefaultExt = "wri"
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK Then

@@ -35,7 +35,7 @@ Module JwModule2
     Private r As Integer
 
     Private temp As Single
-    Public inte As String
+    Public projectName As String
 
     Public kisaitrue As Boolean
     Public dfv As Long
@@ -155,28 +155,28 @@ Module JwModule2
                 If Mai = 0 And no = 0 Then
                     ' An empty Dgv1(20, 100) gives Nothing, which & treats as empty, so the name
                     ' is just the bracketed part.
-                    inte = .Dgv1(20, 100).Value
-                    .SaveFileDialog3.FileName = inte & " 【Jw縦断 本線 】"
+                    projectName = .Dgv1(20, 100).Value
+                    .SaveFileDialog3.FileName = projectName & " 【Jw縦断 本線 】"
                 ElseIf Mai >= 1 And no = 0 Then
-                    inte = .Dgv1(20, 100).Value
-                    .SaveFileDialog3.FileName = inte & " 【Jw縦断 本線 の " & Mai & " 枚目 】"
+                    projectName = .Dgv1(20, 100).Value
+                    .SaveFileDialog3.FileName = projectName & " 【Jw縦断 本線 の " & Mai & " 枚目 】"
                 ElseIf Mai = 0 And no >= 1 Then
-                    inte = .Dgv1(20, 100).Value
+                    projectName = .Dgv1(20, 100).Value
                     ' When Dgv2(1, 300) holds "end1", the branch number in the name comes from
                     ' EdamotNo instead of no.
                     If no <> 0 And CStr(.Dgv2(1, 300).Value) = "end1" Then
-                        .SaveFileDialog3.FileName = inte & " 【Jw縦断 枝線" & EdamotNo & " 】"
+                        .SaveFileDialog3.FileName = projectName & " 【Jw縦断 枝線" & EdamotNo & " 】"
                     Else
-                        .SaveFileDialog3.FileName = inte & " 【Jw縦断 枝線" & no & " 】"
+                        .SaveFileDialog3.FileName = projectName & " 【Jw縦断 枝線" & no & " 】"
                     End If
 
 
                 ElseIf Mai >= 1 And no >= 1 Then
-                    inte = .Dgv1(20, 100).Value
+                    projectName = .Dgv1(20, 100).Value
                     If no <> 0 And CStr(.Dgv2(1, 300).Value) = "end1" Then
-                        .SaveFileDialog3.FileName = inte & " 【Jw縦断 枝線" & EdamotNo & " の " & Mai & " 枚目 】"
+                        .SaveFileDialog3.FileName = projectName & " 【Jw縦断 枝線" & EdamotNo & " の " & Mai & " 枚目 】"
                     Else
-                        .SaveFileDialog3.FileName = inte & " 【Jw縦断 枝線" & no & " の " & Mai & " 枚目 】"
+                        .SaveFileDialog3.FileName = projectName & " 【Jw縦断 枝線" & no & " の " & Mai & " 枚目 】"
                     End If
 
                 End If
@@ -529,13 +529,13 @@ Module JwModule2
 
             With Form1
                 If no = 0 Then
-                    inte = .Dgv1(20, 100).Value
-                    .SaveFileDialog4.FileName = inte & " 【Jw平面 本線 】"
+                    projectName = .Dgv1(20, 100).Value
+                    .SaveFileDialog4.FileName = projectName & " 【Jw平面 本線 】"
                 ElseIf no > 0 Then
-                    inte = .Dgv1(20, 100).Value
+                    projectName = .Dgv1(20, 100).Value
                     ' Cell (0, 0) of the branch table supplies the masu named in the file name.
                     masu = Eda(no)(0, 0).Value
-                    .SaveFileDialog4.FileName = inte & " 【Jw平面 枝線" & no & " をJwで回転角を入力し接続するマスは " & masu & " 】"
+                    .SaveFileDialog4.FileName = projectName & " 【Jw平面 枝線" & no & " をJwで回転角を入力し接続するマスは " & masu & " 】"
                 End If
 
                 If .SaveFileDialog4.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -700,13 +700,13 @@ Module JwModule2
 
             With Form1
                 If no = 0 Then
-                    inte = .Dgv1(20, 100).Value
-                    .SaveFileDialog5.FileName = inte & " 【Jw平面 記載数値 】"
+                    projectName = .Dgv1(20, 100).Value
+                    .SaveFileDialog5.FileName = projectName & " 【Jw平面 記載数値 】"
                 ElseIf no > 0 Then
-                    inte = .Dgv1(20, 100).Value
+                    projectName = .Dgv1(20, 100).Value
                     ' For any branch the name covers main line and branches together; the file
                     ' content does not depend on no.
-                    .SaveFileDialog5.FileName = inte & " 【Jw平面 本線 & 枝線 記載数値 】"
+                    .SaveFileDialog5.FileName = projectName & " 【Jw平面 本線 & 枝線 記載数値 】"
                 End If
 
                 If .SaveFileDialog5.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
