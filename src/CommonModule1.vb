@@ -77,7 +77,7 @@ Module CommonModule1
         End If
         owaru = False
         Form1.Dgv1(col, 100).Value = CStr(v)
-        label.Text = "1/" & CStr(v)
+        label.Text = "1/" & v
         Return True
     End Function
 
@@ -686,7 +686,7 @@ Module CommonModule1
         Dim tempF As Single
         Dim F_R As System.IO.StreamReader
         Dim tempS As String
-        Dim R20 As Integer
+        Dim rowsRead As Integer
         With Form1
             .OpenFileDialog2.Filter = "テキスト(*.wri)|*.wri"
             .OpenFileDialog2.DefaultExt = "wri"
@@ -719,10 +719,10 @@ Module CommonModule1
         Try
             For no = 0 To 5
                 Eda(no).Rows.Clear()
-                R20 = 0
+                rowsRead = 0
                 ' A grid is complete after 101 "[備考]" lines. Grids 0 to 5 are read in that order
                 ' from one stream, so an early stop shifts every later grid.
-                Do Until R20 = 101
+                Do Until rowsRead = 101
 
                     tempS = F_R.ReadLine()
                     ' Each line must start with a four-character tag. A line shorter than that, or
@@ -731,50 +731,50 @@ Module CommonModule1
                     If tempS.Substring(0, 4) = "[番号]" Then
                         ' LoadData is reused for every row, so a tag missing from a row keeps the
                         ' value from the row before.
-                        LoadData(0) = tempS.Substring(4).Clone()
+                        LoadData(0) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[桝種]" Then
-                        LoadData(1) = tempS.Substring(4).Clone()
+                        LoadData(1) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[桝段]" Then
-                        LoadData(2) = tempS.Substring(4).Clone()
+                        LoadData(2) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[桝角]" Then
-                        LoadData(3) = tempS.Substring(4).Clone()
+                        LoadData(3) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[桝向]" Then
-                        LoadData(4) = tempS.Substring(4).Clone()
+                        LoadData(4) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[管底]" Then
-                        LoadData(5) = tempS.Substring(4).Clone()
+                        LoadData(5) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[管差]" Then
-                        LoadData(6) = tempS.Substring(4).Clone()
+                        LoadData(6) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[管高]" Then
-                        LoadData(7) = tempS.Substring(4).Clone()
+                        LoadData(7) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[差高]" Then
-                        LoadData(8) = tempS.Substring(4).Clone()
+                        LoadData(8) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[土被]" Then
-                        LoadData(9) = tempS.Substring(4).Clone()
+                        LoadData(9) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[土差]" Then
-                        LoadData(10) = tempS.Substring(4).Clone()
+                        LoadData(10) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[地盤]" Then
-                        LoadData(11) = tempS.Substring(4).Clone()
+                        LoadData(11) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[距離]" Then
-                        LoadData(12) = tempS.Substring(4).Clone()
+                        LoadData(12) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[追加]" Then
-                        LoadData(13) = tempS.Substring(4).Clone()
+                        LoadData(13) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[勾配]" Then
-                        LoadData(14) = tempS.Substring(4).Clone()
+                        LoadData(14) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[管種]" Then
-                        LoadData(15) = tempS.Substring(4).Clone()
+                        LoadData(15) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[呼径]" Then
-                        LoadData(16) = tempS.Substring(4).Clone()
+                        LoadData(16) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[管値]" Then
-                        LoadData(17) = tempS.Substring(4).Clone()
+                        LoadData(17) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[線色]" Then
-                        LoadData(18) = tempS.Substring(4).Clone()
+                        LoadData(18) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[線種]" Then
-                        LoadData(19) = tempS.Substring(4).Clone()
+                        LoadData(19) = tempS.Substring(4)
                     ElseIf tempS.Substring(0, 4) = "[備考]" Then
-                        LoadData(20) = tempS.Substring(4).Clone()
+                        LoadData(20) = tempS.Substring(4)
                         ' "[備考]" ends a record: the 21 collected values become one row.
                         Eda(no).Rows.Add(LoadData)
-                        R20 = R20 + 1
+                        rowsRead = rowsRead + 1
 
                     Else
                         ' An unknown tag stops filling this grid only. Reading continues with the
