@@ -48,10 +48,10 @@ Module Dgv3Module3
     ''' </summary>
     Dim Hako As Integer
     ''' <summary>
-    ''' dkj scales only the base text height in a band, not the 42 mm band pitch. With i = 1 the row
-    ''' is 419 * 1.05 = 439.95 mm; with i = 2 it is 481.95 mm.
+    ''' TextRowScale scales only the base text height in a band, not the 42 mm band pitch. With
+    ''' i = 1 the row is 419 * 1.05 = 439.95 mm; with i = 2 it is 481.95 mm.
     ''' </summary>
-    Dim dkj As Single = 1.05
+    Dim TextRowScale As Single = 1.05
 
     ''' <summary>
     ''' Converts sheet millimetres to drawing units. 120 * EJx = 4285.716 and 140 * EJx = 5000.002,
@@ -61,9 +61,7 @@ Module Dgv3Module3
     Private Const EJx As Single = 35.7143   'ミリメートルの定数
     Private Const EJy As Single = -33.11257
     ''' <summary>
-    ''' Sheet offsets added before scaling. Several formulas below spell out 20, -90, 35.714298...
-    ''' and -33.112571... as literals instead of Hx, Hy, EJx and EJy. Changing a constant here does
-    ''' not move those lines.
+    ''' Sheet offsets added before scaling.
     ''' </summary>
     Private Const Hx As Single = 20 'シートの位置変移
     Private Const Hy As Single = -90
@@ -342,8 +340,6 @@ Module Dgv3Module3
     Public Sub Syukusyaku() '記入
         Try
             With Form1
-                Dim nibi As String
-                Dim uenisi2Ba2 As String
                 Dim Dan As Integer
 
                 ''　黒図記入部
@@ -357,7 +353,7 @@ Module Dgv3Module3
                     XX = 10000 - CSng(.Dgv1(18, 100).Value) * (20 + 50)
                     XX = Format(CSng(XX) / 1000, "#0.##0")
                     '　　凡例
-                    XXY = 10000 + CSng(.Dgv1(18, 100).Value) * Hx
+                    XXY = 10000 + CSng(.Dgv1(18, 100).Value) * 20
                     XXY = Format(CSng(XXY) / 1000, "#0.##0")
 
                     For r = 0 To .Dgv3.RowCount - 2
@@ -472,11 +468,9 @@ Module Dgv3Module3
                             .Dgv3(7, r).Value = 2240.0007861328127 '記入開始点
                             .Dgv3(8, r).Value = -11708.60535888672 '記入開始点
                             If CStr(.Dgv2(17, 34).Value) = "1" Then  '寸法値
-                                ' nibi is a String. With Dgv2(17, 34) = "1", the printed ratio is
-                                ' Dgv1(19, 100) times Dgv2(17, 31); for example, 500 and 2 give "
-                                ' 1/1000".
-                                nibi = CSng(.Dgv1(19, 100).Value) * CSng(.Dgv2(17, 31).Value)
-                                .Dgv3(11, r).Value = " 1/" & nibi
+                                ' With Dgv2(17, 34) = "1", the printed ratio is Dgv1(19, 100) times
+                                ' Dgv2(17, 31); for example, 500 and 2 give " 1/1000".
+                                .Dgv3(11, r).Value = " 1/" & CSng(.Dgv1(19, 100).Value) * CSng(.Dgv2(17, 31).Value)
                             Else
 
                                 .Dgv3(11, r).Value = " 1/" & CStr(.Dgv1(19, 100).Value) '記入
@@ -494,8 +488,7 @@ Module Dgv3Module3
                             .Dgv3(28, r).Value = 4009.6442643356327 '記入開始点
                             .Dgv3(29, r).Value = -11160.592296981811 '記入開始点
                             If CStr(.Dgv2(17, 34).Value) = "1" Then  '寸法値
-                                uenisi2Ba2 = CSng(.Dgv1(18, 100).Value) * CSng(.Dgv2(17, 31).Value)
-                                .Dgv3(32, r).Value = " 1/" & uenisi2Ba2
+                                .Dgv3(32, r).Value = " 1/" & CSng(.Dgv1(18, 100).Value) * CSng(.Dgv2(17, 31).Value)
                             Else
                                 .Dgv3(32, r).Value = " 1/" & CStr(.Dgv1(18, 100).Value) '記入
                             End If
@@ -876,7 +869,7 @@ Module Dgv3Module3
                                 .Dgv3(28, r).Value = (Xiti + Hx) * 1.09 * EJx  'rg　各縮尺図の間隔の幅を計算する。間隔の幅は35.714298248291016
                                 ' Band i text row is at (419 * 1.05 + 42 * (i - 1)) mm, so band 1
                                 ' is at 439.95 mm and band 2 at 481.95 mm.
-                                .Dgv3(29, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(29, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(32, r).Value = Eda(no)(0, rr - 1).Value
                                 .Dgv3(27, r).Value = 100
                                 Exit For
@@ -902,7 +895,7 @@ Module Dgv3Module3
                                 ' Later stations sit at Mk * YokoSyuku * 28 + Xiti + YokoX + Hx
                                 ' mm, with no 1.09 factor.
                                 .Dgv3(28, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(29, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(29, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(32, r).Value = Eda(no)(0, rr).Value
                                 .Dgv3(27, r).Value = 100
                                 Exit For
@@ -930,7 +923,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(46, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(49, r).Value = Format(CSng(Eda(no)(9, rr - 1).Value), "#0.##0")
                                 .Dgv3(50, r).Value = 100
                                 Exit For
@@ -953,7 +946,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(46, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(49, r).Value = Format(CSng(Eda(no)(9, rr).Value), "#0.##0")
                                 .Dgv3(50, r).Value = 100
                                 Exit For
@@ -980,7 +973,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(46, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(49, r).Value = Format(CSng(Eda(no)(10, rr - 1).Value), "#0.##0")
                                 .Dgv3(50, r).Value = 100
                                 Exit For
@@ -1003,7 +996,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(46, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(49, r).Value = Format(CSng(Eda(no)(10, rr).Value), "#0.##0")
                                 .Dgv3(50, r).Value = 100
                                 Exit For
@@ -1029,7 +1022,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(46, r).Value = (421 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (421 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 26).Value) = "1" Then '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(49, r).Value = Format(CSng(Eda(no)(7, rr - 1).Value), "##0.##0")
@@ -1062,7 +1055,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(46, r).Value = (421 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (421 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 26).Value) = "1" Then '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(49, r).Value = Format(CSng(Eda(no)(7, rr).Value), "##0.##0")
@@ -1093,7 +1086,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(46, r).Value = (421 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (421 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 26).Value) = "1" Then '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(49, r).Value = Format(CSng(Eda(no)(8, rr - 1).Value), "##0.##0")
@@ -1123,7 +1116,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(50, r).Value, temp) = False Then
                                 .Dgv3(45, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(46, r).Value = (421 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(46, r).Value = (421 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 26).Value) = "1" Then '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(49, r).Value = Format(CSng(Eda(no)(8, rr).Value), "##0.##0")
@@ -1158,7 +1151,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 27).Value) = "1" Then  '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(43, r).Value = Format(CSng(Eda(no)(11, rr - 1).Value), "##0.#0")
@@ -1190,7 +1183,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 27).Value) = "1" Then  '寸法値
                                     If Single.TryParse(.Dgv2(17, 28).Value, temp) = False Then
                                         .Dgv3(43, r).Value = Format(CSng(Eda(no)(11, rr).Value), "##0.#0")
@@ -1225,7 +1218,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(43, r).Value = Format(CSng(Eda(no)(13, rr - 1).Value), "##0.#0")
                                 .Dgv3(44, r).Value = 100
                                 Exit For
@@ -1248,7 +1241,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(43, r).Value = Format(CSng(Eda(no)(13, rr).Value), "##0.#0")
                                 .Dgv3(44, r).Value = 100
                                 Exit For
@@ -1274,7 +1267,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Xiti + Hx) * 1.09 * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(43, r).Value = Format(CSng(Eda(no)(12, rr - 1).Value), "##0.#0")
                                 .Dgv3(44, r).Value = 100
                                 Exit For
@@ -1296,7 +1289,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(44, r).Value, temp) = False Then
                                 .Dgv3(39, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                                .Dgv3(40, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(40, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(43, r).Value = Format(CSng(Eda(no)(12, rr).Value), "##0.#0")
                                 .Dgv3(44, r).Value = 100
                                 Exit For
@@ -1323,7 +1316,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(38, r).Value, temp) = False Then
                                 .Dgv3(33, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value)) * YokoSyuku * 28 + YokoXX + Hx) * EJx
-                                .Dgv3(34, r).Value = (414 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(34, r).Value = (414 * TextRowScale + (42 * (i - 1))) * EJy
                                 ' "2" multiplies by 10 (3.5 prints as "35.0"). "1" and any other
                                 ' value print as is, with one decimal.
                                 If CStr(.Dgv2(17, 29).Value) = "1" Then  '寸法値
@@ -1357,8 +1350,8 @@ Module Dgv3Module3
                                 ' Places the text near the middle, using the term Mk - L + (L -
                                 ' 0.9) / 2. With Mk = 40 and L = 10 that is 34.55 before scaling.
                                 ' Writes to columns 19 to 24.
-                                .Dgv3(19, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value) + (CSng(Eda(no)(12, rr).Value) - 0.9) / 2) * YokoSyuku * 28 - 10 + YokoXX + 20) * EJx
-                                .Dgv3(20, r).Value = (410 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(19, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value) + (CSng(Eda(no)(12, rr).Value) - 0.9) / 2) * YokoSyuku * 28 - 10 + YokoXX + Hx) * EJx
+                                .Dgv3(20, r).Value = (410 * TextRowScale + (42 * (i - 1))) * EJy
                                 If CStr(.Dgv2(17, 29).Value) = "1" Then  '寸法値
 
                                     .Dgv3(23, r).Value = Format(CSng(Eda(no)(14, rr).Value), "##0.0")
@@ -1391,7 +1384,7 @@ Module Dgv3Module3
                         For r = 0 To .Dgv3.RowCount - 2
                             If Single.TryParse(.Dgv3(27, r).Value, temp) = False Then
                                 .Dgv3(28, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value)) * YokoSyuku * 28 + YokoXX + Hx) * EJx
-                                .Dgv3(29, r).Value = (419 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(29, r).Value = (419 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(32, r).Value = CStr(Eda(no)(15, rr).Value) & CStr(Eda(no)(16, rr).Value)
                                 .Dgv3(27, r).Value = 100
                                 Exit For
@@ -1415,8 +1408,8 @@ Module Dgv3Module3
                             If Single.TryParse(.Dgv3(12, r).Value, temp) = False Then
                                 ' Like KansyuAB, but centred with (L - 1.2) / 2 and written to
                                 ' columns 7 to 12.
-                                .Dgv3(7, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value) + (CSng(Eda(no)(12, rr).Value) - 1.2) / 2) * YokoSyuku * 28 - 10 + YokoXX + 20) * EJx
-                                .Dgv3(8, r).Value = (410 * dkj + (42 * (i - 1))) * EJy
+                                .Dgv3(7, r).Value = 120 + ((Mk - CSng(Eda(no)(12, rr).Value) + (CSng(Eda(no)(12, rr).Value) - 1.2) / 2) * YokoSyuku * 28 - 10 + YokoXX + Hx) * EJx
+                                .Dgv3(8, r).Value = (410 * TextRowScale + (42 * (i - 1))) * EJy
                                 .Dgv3(11, r).Value = CStr(Eda(no)(15, rr).Value) & CStr(Eda(no)(16, rr).Value)
 
                                 .Dgv3(12, r).Value = 100
@@ -1444,7 +1437,7 @@ Module Dgv3Module3
                     For r = 0 To .Dgv3.RowCount - 2
                         If Single.TryParse(.Dgv3(27, r).Value, temp) = False Then
                             .Dgv3(28, r).Value = (Xiti + Hx) * 1.09 * EJx
-                            .Dgv3(29, r).Value = (422 * dkj + (42 * (i - 1))) * EJy
+                            .Dgv3(29, r).Value = (422 * TextRowScale + (42 * (i - 1))) * EJy
                             .Dgv3(32, r).Value = "*"
                             .Dgv3(27, r).Value = 100
                             Exit For
@@ -1466,7 +1459,7 @@ Module Dgv3Module3
                     For r = 0 To .Dgv3.RowCount - 2
                         If Single.TryParse(.Dgv3(27, r).Value, temp) = False Then
                             .Dgv3(28, r).Value = (Mk * YokoSyuku * 28 + Xiti + YokoX + Hx) * EJx
-                            .Dgv3(29, r).Value = (422 * dkj + (42 * (i - 1))) * EJy
+                            .Dgv3(29, r).Value = (422 * TextRowScale + (42 * (i - 1))) * EJy
                             .Dgv3(32, r).Value = "*"
                             .Dgv3(27, r).Value = 100
                             Exit For
@@ -1740,7 +1733,7 @@ Module Dgv3Module3
     Public Sub JibanSen() '地盤線位置
         With Form1
             ' TateSyuku = 20 / Dgv1(18, 100); for example, 100 gives 0.2.
-            TateSyuku = Hx / CSng(.Dgv1(18, 100).Value)
+            TateSyuku = 20 / CSng(.Dgv1(18, 100).Value)
             If Single.TryParse(Eda(no)(11, rr).Value, temp) Then
                 For r = 0 To .Dgv3.RowCount - 2
                     If Single.TryParse(.Dgv3(63, r).Value, temp) = False Then
@@ -1767,10 +1760,10 @@ Module Dgv3Module3
     ''' </summary>
     Public Sub JibanSensirusi() '地盤線しるし
         Dim jibanhaba As Single
-        Dim balaa As Single
-        Dim balab As Single
-        Dim balac As Single
-        Dim balad As Single
+        Dim startGroundY As Single
+        Dim endGroundY As Single
+        Dim startOffset As Single
+        Dim endOffset As Single
         Dim Ratio As Single = 0.05
         With Form1
             If CSng(Eda(no)(12, rr).Value) * YokoSyuku > 1 Then
@@ -1786,33 +1779,33 @@ Module Dgv3Module3
                     For r = 0 To .Dgv3.RowCount - 2
                         If Single.TryParse(.Dgv3(63, r).Value, temp) = False Then
                             .Dgv3(59, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value) / 2) * YokoSyuku * 28 + 120 + Hx) * EJx
-                            balaa = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            balab = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            ' balac and balad are half the height difference between the ends, so
-                            ' every branch lands on the same midpoint. When the ends are level,
-                            ' the offset is 0.
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balad
+                            startGroundY = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            endGroundY = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            ' startOffset and endOffset are half the height difference between
+                            ' the ends, so every branch lands on the same midpoint. When the ends
+                            ' are level, the offset is 0.
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
                             End If
 
                             ' Each stroke spans 4.5 mm in x and 4.5 mm in y from its start point.
-                            .Dgv3(61, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value) / 2) * YokoSyuku * 28 + 120 - 4.5 + 20) * 35.714298248291016
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + balad
+                            .Dgv3(61, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value) / 2) * YokoSyuku * 28 + 120 - 4.5 + Hx) * EJx
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
                             End If
 
                             .Dgv3(63, r).Value = 100
@@ -1825,36 +1818,36 @@ Module Dgv3Module3
                             ' middle. Their vertical offset is the half difference scaled by 1 + 1
                             ' / Ratio or 1 - 1 / Ratio, with the sign depending on which end is
                             ' higher.
-                            .Dgv3(59, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 + 2.8 + 120 + 20) * 35.714298248291016
-                            balaa = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            balab = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                balac = balac + balac / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                balad = balad - balad / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balad
+                            .Dgv3(59, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 + 2.8 + 120 + Hx) * EJx
+                            startGroundY = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            endGroundY = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset + startOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                endOffset = endOffset - endOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                balac = balac + balac / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset + startOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
                             End If
 
-                            .Dgv3(61, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 + 2.8 + 120 - 4.5 + 20) * 35.714298248291016
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                balac = balac + balac / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                balad = balad - balad / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balad
+                            .Dgv3(61, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 + 2.8 + 120 - 4.5 + Hx) * EJx
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset + startOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                endOffset = endOffset - endOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                balac = balac + balac / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset + startOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
                             End If
 
                             .Dgv3(63, r).Value = 100
@@ -1863,36 +1856,36 @@ Module Dgv3Module3
                     Next
                     For r = 0 To .Dgv3.RowCount - 2
                         If Single.TryParse(.Dgv3(63, r).Value, temp) = False Then
-                            .Dgv3(59, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 - 2.8 + 120 + 20) * 35.714298248291016
-                            balaa = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            balab = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                balac = balac - balac / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                balad = balad + balad / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balad
+                            .Dgv3(59, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 - 2.8 + 120 + Hx) * EJx
+                            startGroundY = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            endGroundY = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset - startOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                endOffset = endOffset + endOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                balac = balac - balac / Ratio
-                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset - startOffset / Ratio
+                                .Dgv3(60, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + Hy) * EJy + startOffset
                             End If
 
-                            .Dgv3(61, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 - 2.8 + 120 - 4.5 + 20) * 35.714298248291016
-                            If balaa < balab Then
-                                balac = (balab - balaa) / 2
-                                balac = balac - balac / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balac
-                            ElseIf balaa > balab Then
-                                balad = (balaa - balab) / 2
-                                balad = balad + balad / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balad
+                            .Dgv3(61, r).Value = ((Mk - (CSng(Eda(no)(12, rr).Value) / 2)) * YokoSyuku * 28 - 2.8 + 120 - 4.5 + Hx) * EJx
+                            If startGroundY < endGroundY Then
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset - startOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
+                            ElseIf startGroundY > endGroundY Then
+                                endOffset = (startGroundY - endGroundY) / 2
+                                endOffset = endOffset + endOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + endOffset
                             Else
-                                balac = (balab - balaa) / 2
-                                balac = balac - balac / Ratio
-                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + -90) * -33.112571716308594 + balac
+                                startOffset = (endGroundY - startGroundY) / 2
+                                startOffset = startOffset - startOffset / Ratio
+                                .Dgv3(62, r).Value = ((CSng(Eda(no)(11, rr - 1).Value) - 10) * -151 * TateSyuku + 269 + 4.5 + Hy) * EJy + startOffset
                             End If
 
                             .Dgv3(63, r).Value = 100
@@ -1922,9 +1915,9 @@ Module Dgv3Module3
                         .Dgv3(54, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value)) * YokoSyuku * 28 + 120 + Hx) * EJx
                         ' (10 - level) * 100 * 1.51 * TateSyuku equals the JibanSen mapping, so
                         ' the pipe and the ground share the vertical scale.
-                        .Dgv3(55, r).Value = ((10 - CSng(Eda(no)(8, rr - 1).Value)) * 100 * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(55, r).Value = ((10 - CSng(Eda(no)(8, rr - 1).Value)) * 100 * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(56, r).Value = (Mk * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(57, r).Value = ((10 - CSng(Eda(no)(7, rr).Value)) * 100 * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(57, r).Value = ((10 - CSng(Eda(no)(7, rr).Value)) * 100 * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(58, r).Value = 100
                         Exit For
                     End If
@@ -1938,9 +1931,9 @@ Module Dgv3Module3
                         ' The second line subtracts column 17 / 10 in hundredths of a level unit,
                         ' which is column 17 / 1000 level units, drawing it higher. With 300 and
                         ' TateSyuku 0.2, that is 0.3 * 30.2 = 9.06 mm.
-                        .Dgv3(55, r).Value = (((10 - CSng(Eda(no)(8, rr - 1).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(55, r).Value = (((10 - CSng(Eda(no)(8, rr - 1).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(56, r).Value = (Mk * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(57, r).Value = (((10 - CSng(Eda(no)(7, rr).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(57, r).Value = (((10 - CSng(Eda(no)(7, rr).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(58, r).Value = 100
                         Exit For
                     End If
@@ -1951,9 +1944,9 @@ Module Dgv3Module3
                         .Dgv3(52, r).Value = CSng(Eda(no)(18, rr).Value)
                         .Dgv3(53, r).Value = CSng(Eda(no)(19, rr).Value)
                         .Dgv3(54, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value)) * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(55, r).Value = ((10 - CSng(Eda(no)(7, rr - 1).Value)) * 100 * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(55, r).Value = ((10 - CSng(Eda(no)(7, rr - 1).Value)) * 100 * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(56, r).Value = (Mk * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(57, r).Value = ((10 - CSng(Eda(no)(7, rr).Value)) * 100 * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(57, r).Value = ((10 - CSng(Eda(no)(7, rr).Value)) * 100 * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(58, r).Value = 100
                         Exit For
                     End If
@@ -1964,9 +1957,9 @@ Module Dgv3Module3
                         .Dgv3(52, r).Value = CSng(Eda(no)(18, rr).Value)
                         .Dgv3(53, r).Value = CSng(Eda(no)(19, rr).Value)
                         .Dgv3(54, r).Value = ((Mk - CSng(Eda(no)(12, rr).Value)) * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(55, r).Value = (((10 - CSng(Eda(no)(7, rr - 1).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(55, r).Value = (((10 - CSng(Eda(no)(7, rr - 1).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(56, r).Value = (Mk * YokoSyuku * 28 + 120 + Hx) * EJx
-                        .Dgv3(57, r).Value = (((10 - CSng(Eda(no)(7, rr).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + -90) * -33.112571716308594
+                        .Dgv3(57, r).Value = (((10 - CSng(Eda(no)(7, rr).Value)) * 100 - CSng(Eda(no)(17, rr).Value) / 10) * 1.51 * TateSyuku + 269 + Hy) * EJy
                         .Dgv3(58, r).Value = 100
                         Exit For
                     End If
