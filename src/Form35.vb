@@ -92,10 +92,10 @@ Public Class Form35
 
             MiniHougaku = 0
             If Single.TryParse(Eda(0)(17, 100).Value, dans) = False Then
-                Mimheimensyuku = 5
+                Miniheimensyuku = 5
 
             Else
-                Mimheimensyuku = 1000 / Eda(0)(17, 100).Value
+                Miniheimensyuku = 1000 / Eda(0)(17, 100).Value
             End If
 
 
@@ -109,7 +109,7 @@ Public Class Form35
             ' The plan origin is the bitmap centre (600, 400). With PictureBox2 at (-585, -303) it
             ' first sits at (15, 97) in Panel1, and the first segment runs GrapWari px to the
             ' right.
-            GrapWari = Eda(CommonModule1.no)(12, 1).Value * Mimheimensyuku
+            GrapWari = Eda(CommonModule1.no)(12, 1).Value * Miniheimensyuku
 
             '座標系の中心を移動する
             g.TranslateTransform(PictureBox2.Width / 2, PictureBox2.Height / 2)

@@ -38,7 +38,7 @@ Module HeimenDgv3Module5
     Public motoy As Single
     Public endx As Single
     Public endy As Single
-    Public Mimheimensyuku As Single
+    Public Miniheimensyuku As Single
     Dim shinmotox As Single
     Dim shinmotoy As Single
 
@@ -1207,7 +1207,7 @@ Module HeimenDgv3Module5
                 ' are kept if they are 10–99 and multiplied by 10; 45 gives 450. Everything else
                 ' gives "3000".
                 If yuutyou <> "" Then
-                    cou = CInt(yuutyou.Length.ToString)
+                    cou = yuutyou.Length
                     If cou > 3 Then
                         If .Dgv2(17, 90).Value = "1" Then
                             Msstr = yuutyou.Substring(cou - 3, 3)
@@ -1552,20 +1552,20 @@ Module HeimenDgv3Module5
     ''' so a row is always written. A non-numeric level throws into HeimenHyomoji's Catch.
     ''' </summary>
     Public Sub HyouHikiTenN01()
-        Dim ang As Single
+        Dim kouteisa As Single
         With Form1
             Dim max As Integer = .Dgv3.RowCount - 2
             r = 0
             While r <= max
-                If Single.TryParse(.Dgv3(57, r).Value, ang) = False Then
+                If Single.TryParse(.Dgv3(57, r).Value, kouteisa) = False Then
                     .Dgv3(52, r).Value = "1000"
                     .Dgv3(53, r).Value = 0 + -800 * noR
-                    ang = Math.Round((Eda(no)(11, 0).Value - .Dgv1(11, Ten).Value) * 100, MidpointRounding.AwayFromZero)
-                    If ang > 0 Then
-                        .Dgv3(54, r).Value = "(+" & ang & ")"
-                    ElseIf ang < 0 Then
-                        .Dgv3(54, r).Value = "(" & ang & ")"
-                    ElseIf ang = 0 Then
+                    kouteisa = Math.Round((Eda(no)(11, 0).Value - .Dgv1(11, Ten).Value) * 100, MidpointRounding.AwayFromZero)
+                    If kouteisa > 0 Then
+                        .Dgv3(54, r).Value = "(+" & kouteisa & ")"
+                    ElseIf kouteisa < 0 Then
+                        .Dgv3(54, r).Value = "(" & kouteisa & ")"
+                    ElseIf kouteisa = 0 Then
                         .Dgv3(54, r).Value = "(" & "±" & 0 & ")"
                     End If
 
@@ -1662,7 +1662,7 @@ Module HeimenDgv3Module5
         End With
     End Sub
     Public Sub HyouTenHiki()
-        Dim ang, ta As Single
+        Dim kouteisa, ta As Single
         With Form1
             Dim max As Integer = .Dgv3.RowCount - 2
             r = 0
@@ -1670,12 +1670,12 @@ Module HeimenDgv3Module5
                 If Single.TryParse(.Dgv3(57, r).Value, ta) = False Then
                     .Dgv3(52, r).Value = "1000"
                     .Dgv3(53, r).Value = 0 + (hr * -800) + (-800 * noR)
-                    ang = Math.Round((Eda(no)(11, hr).Value - .Dgv1(11, Ten).Value) * 100, MidpointRounding.AwayFromZero)
-                    If ang > 0 Then
-                        .Dgv3(54, r).Value = "(+" & ang & ")"
-                    ElseIf ang < 0 Then
-                        .Dgv3(54, r).Value = "(" & ang & ")"
-                    ElseIf ang = 0 Then
+                    kouteisa = Math.Round((Eda(no)(11, hr).Value - .Dgv1(11, Ten).Value) * 100, MidpointRounding.AwayFromZero)
+                    If kouteisa > 0 Then
+                        .Dgv3(54, r).Value = "(+" & kouteisa & ")"
+                    ElseIf kouteisa < 0 Then
+                        .Dgv3(54, r).Value = "(" & kouteisa & ")"
+                    ElseIf kouteisa = 0 Then
                         .Dgv3(54, r).Value = "(" & "±" & 0 & ")"
                     End If
 
@@ -2297,7 +2297,7 @@ Module HeimenDgv3Module5
     End Sub
 
     ''' <summary>
-    ''' Computes the end of segment rg of the small plan, scaled by Mimheimensyuku with no × 1000
+    ''' Computes the end of segment rg of the small plan, scaled by Miniheimensyuku with no × 1000
     ''' and no side sign. rg = 2 assumes segment 1 runs from the origin along +x. rg ≥ 3 chains from
     ''' the end stored by the previous call, so calls must go in rg order starting at 2. rg below 2
     ''' leaves endx and endy unchanged. Example: L1 = 10, L2 = 5, scale 2 and MiniHougaku 90 give
@@ -2306,19 +2306,19 @@ Module HeimenDgv3Module5
     Public Sub MiniSinCos()
         With Form1
             If rg = 2 Then
-                endx = (Eda(no)(12, 2).Value * Mimheimensyuku * (Math.Cos((MiniHougaku * Math.PI) / 180))) + Eda(no)(12, 1).Value * Mimheimensyuku
+                endx = (Eda(no)(12, 2).Value * Miniheimensyuku * (Math.Cos((MiniHougaku * Math.PI) / 180))) + Eda(no)(12, 1).Value * Miniheimensyuku
 
                 shinmotox = endx
-                endy = (Eda(no)(12, 2).Value * Mimheimensyuku * (Math.Sin((MiniHougaku * Math.PI) / 180)))
+                endy = (Eda(no)(12, 2).Value * Miniheimensyuku * (Math.Sin((MiniHougaku * Math.PI) / 180)))
 
                 shinmotoy = endy
             ElseIf rg >= 3 Then
                 motox = shinmotox
                 motoy = shinmotoy
-                endx = motox + (Eda(no)(12, rg).Value * Mimheimensyuku * (Math.Cos((MiniHougaku * Math.PI) / 180)))
+                endx = motox + (Eda(no)(12, rg).Value * Miniheimensyuku * (Math.Cos((MiniHougaku * Math.PI) / 180)))
 
                 shinmotox = endx
-                endy = motoy + (Eda(no)(12, rg).Value * Mimheimensyuku * (Math.Sin((MiniHougaku * Math.PI) / 180)))
+                endy = motoy + (Eda(no)(12, rg).Value * Miniheimensyuku * (Math.Sin((MiniHougaku * Math.PI) / 180)))
 
                 shinmotoy = endy
             End If
