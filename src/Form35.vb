@@ -16,7 +16,7 @@ Public Class Form35
 
     Private Sub Form35_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
         Dim dans As Single
-        Dim startx, motox, moyo, motoyo, ue, we As Single
+        Dim sakix, motox, moyo, motoyo, ue, we As Single
         Dim g As Graphics = Nothing, g1 As Graphics = Nothing, font As Font = Nothing, pen1 As Pen = Nothing
         Try
             CommonModule1.tabNo = Form1.TabControl1.SelectedIndex
@@ -37,10 +37,10 @@ Public Class Form35
 
             End If
 
-            Dim uhtpTime As Single
+            Dim miniYokoSyuku As Single
             Dim Owari As Single
             Dim GrapWari As Single
-            Dim Uetpyop As Single
+            Dim miniTateSyuku As Single
 
             font = New Font("ＭＳ ゴシック", 6, FontStyle.Regular)
             Dim Nom, kame As String
@@ -61,17 +61,17 @@ Public Class Form35
             g1.DrawLine(Pens.Black, 10, 20, 30, 10)
 
             If Single.TryParse(Eda(0)(19, 100).Value, dans) = False Then
-                uhtpTime = 5
+                miniYokoSyuku = 5
             Else
                 ' Horizontal profile scale: a value of 200 gives 5 px per unit of the column 13
                 ' distance; 5 is used when the cell does not parse.
-                uhtpTime = 1000 / Eda(0)(19, 100).Value
+                miniYokoSyuku = 1000 / Eda(0)(19, 100).Value
             End If
 
             If Single.TryParse(Eda(0)(18, 100).Value, dans) = False Then
-                Uetpyop = 1
+                miniTateSyuku = 1
             Else
-                Uetpyop = 50 / Eda(0)(18, 100).Value
+                miniTateSyuku = 50 / Eda(0)(18, 100).Value
             End If
 
             ' The title is set only inside the loop, so it stays empty if row 1 has no numeric
@@ -153,27 +153,27 @@ Public Class Form35
             ' Walks rows from 1 while column 13 parses; each pass draws the segment from row rg -
             ' 1 to row rg, so row 0 only serves as a start point.
             While Single.TryParse(Eda(CommonModule1.no)(13, rg).Value, dans)
-                startx = Eda(CommonModule1.no)(13, rg).Value * uhtpTime
-                motox = Eda(CommonModule1.no)(13, rg - 1).Value * uhtpTime
-                ' Profile y is (10 - level) * 10 * Uetpyop + 35, so higher levels draw higher.
-                ' With Uetpyop 1, level 10 gives y 35 and level 8 gives y 55.
-                moyo = (10 - Eda(CommonModule1.no)(7, rg).Value) * 10 * Uetpyop + 35
+                sakix = Eda(CommonModule1.no)(13, rg).Value * miniYokoSyuku
+                motox = Eda(CommonModule1.no)(13, rg - 1).Value * miniYokoSyuku
+                ' Profile y is (10 - level) * 10 * miniTateSyuku + 35, so higher levels draw
+                ' higher. With miniTateSyuku 1, level 10 gives y 35 and level 8 gives y 55.
+                moyo = (10 - Eda(CommonModule1.no)(7, rg).Value) * 10 * miniTateSyuku + 35
                 ' The segment starts at the previous row's column 8 when it parses, otherwise at
                 ' its column 7.
                 If Single.TryParse(Eda(CommonModule1.no)(8, rg - 1).Value, dans) = False Then
-                    motoyo = (10 - Eda(CommonModule1.no)(7, rg - 1).Value) * 10 * Uetpyop + 35
+                    motoyo = (10 - Eda(CommonModule1.no)(7, rg - 1).Value) * 10 * miniTateSyuku + 35
                 Else
-                    motoyo = (10 - Eda(CommonModule1.no)(8, rg - 1).Value) * 10 * Uetpyop + 35
+                    motoyo = (10 - Eda(CommonModule1.no)(8, rg - 1).Value) * 10 * miniTateSyuku + 35
                 End If
 
-                ue = (10 - Eda(CommonModule1.no)(11, rg - 1).Value) * 10 * Uetpyop + 35
-                we = (10 - Eda(CommonModule1.no)(11, rg).Value) * 10 * Uetpyop + 35
+                ue = (10 - Eda(CommonModule1.no)(11, rg - 1).Value) * 10 * miniTateSyuku + 35
+                we = (10 - Eda(CommonModule1.no)(11, rg).Value) * 10 * miniTateSyuku + 35
 
                 Dim pen As New Pen(Color.Black, 1)
                 pen.DashStyle = Drawing2D.DashStyle.Solid
-                g1.DrawLine(pen, 10 + startx, 20, 10 + startx, 70)
-                g1.DrawLine(pen, 10 + startx, 20, 30 + startx, 10)
-                g1.DrawLine(pen, 10 + motox, ue, 10 + startx, we)
+                g1.DrawLine(pen, 10 + sakix, 20, 10 + sakix, 70)
+                g1.DrawLine(pen, 10 + sakix, 20, 30 + sakix, 10)
+                g1.DrawLine(pen, 10 + motox, ue, 10 + sakix, we)
                 ' Colour and dash for both the profile segment and the plan segment come from row
                 ' rg, so pen1 keeps the last row's style for the next plan line.
                 If Eda(CommonModule1.no)(18, rg).Value = 8 Then
@@ -217,10 +217,10 @@ Public Class Form35
 
                 End If
 
-                g1.DrawLine(pen, 10 + motox, motoyo, 10 + startx, moyo)
+                g1.DrawLine(pen, 10 + motox, motoyo, 10 + sakix, moyo)
                 pen.Dispose()
                 kame = Strings.Left(Eda(CommonModule1.no)(1, rg).Value, 1)
-                g1.DrawString(kame, font, Brushes.Black, 7 + startx, 71)
+                g1.DrawString(kame, font, Brushes.Black, 7 + sakix, 71)
                 If Form1.Dgv2(1, 300).Value = "end1" Then
                     ' For branch 0 only column 9 counts; other branches prefer column 10 when it
                     ' parses, else column 9. The strict > keeps the earlier manhole on a tie.
@@ -300,8 +300,7 @@ Public Class Form35
 
     Private Sub Panel1_DragDrop(sender As Object, e As DragEventArgs) Handles SplitContainer1.Panel1.DragDrop
 
-        Dim point As New Point
-        point = New Point(e.X, e.Y)
+        Dim point As New Point(e.X, e.Y)
         Try
             'Move モードかどうかと Picture Box オブジェクトかどうかをチェック
             If (e.Effect = DragDropEffects.Move) AndAlso
@@ -312,11 +311,11 @@ Public Class Form35
                     GetType(PictureBox)), PictureBox)
 
                 '「移動する座標の差分 = 現在座標 - ドラッグ開始座標」で差分を求める
-                Dim diffX As Integer = pic.Location.X + (point.X - start_pt.X)
-                Dim diffY As Integer = pic.Location.Y + (point.Y - start_pt.Y)
+                Dim newX As Integer = pic.Location.X + (point.X - start_pt.X)
+                Dim newY As Integer = pic.Location.Y + (point.Y - start_pt.Y)
 
                 '求めた差分を PictureBox の位置に設定
-                pic.Location = New Point(diffX, diffY)
+                pic.Location = New Point(newX, newY)
 
             End If
 

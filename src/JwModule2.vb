@@ -242,7 +242,7 @@ Module JwModule2
                         End If
 
                         'lt nカン番号
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         '文字座標
                         r = 0
                         ' The cn lines before a section are written even when the section has no
@@ -251,7 +251,7 @@ Module JwModule2
                             Do Until Single.TryParse(.Dgv3(12, r).Value, temp) = False '更新終わり時の列がない場合にとる値
                                 ' The text follows a single double quote and is written as the
                                 ' cell holds it. An empty cell gives a line ending at the quote.
-                                myw.WriteLine("ch " & CSng(.Dgv3(7, r).Value) & " " & CSng(.Dgv3(8, r).Value) & " " & CStr("""") & CStr(.Dgv3(11, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(7, r).Value) & " " & CSng(.Dgv3(8, r).Value) & " " & """" & CStr(.Dgv3(11, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -274,11 +274,11 @@ Module JwModule2
                         Else
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 24).Value))
                         End If
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 23).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 23).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(18, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(18, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(13, r).Value) & " " & CSng(.Dgv3(14, r).Value) & " " & CSng(.Dgv3(15, r).Value) & " " & CSng(.Dgv3(16, r).Value) & " " & CStr("""") & CStr(.Dgv3(17, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(13, r).Value) & " " & CSng(.Dgv3(14, r).Value) & " " & CSng(.Dgv3(15, r).Value) & " " & CSng(.Dgv3(16, r).Value) & " " & """" & CStr(.Dgv3(17, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -300,11 +300,11 @@ Module JwModule2
                         Else
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 22).Value))
                         End If
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(24, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(24, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(19, r).Value) & " " & CSng(.Dgv3(20, r).Value) & " " & CStr("""") & CStr(.Dgv3(23, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(19, r).Value) & " " & CSng(.Dgv3(20, r).Value) & " " & """" & CStr(.Dgv3(23, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -327,14 +327,14 @@ Module JwModule2
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 22).Value))
                         End If
 
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(27, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(27, r).Value, temp) = False '更新終わり時の列がない場合にとる値
                                 ' In this and the next three sections the last two numbers are
                                 ' fixed at 0 and 10, whereas the section built from columns 13 to
                                 ' 16 reads them from the grid.
-                                myw.WriteLine("ch " & CSng(.Dgv3(28, r).Value) & " " & CSng(.Dgv3(29, r).Value) & " " & 0 & " " & 10 & " " & CStr("""") & CStr(.Dgv3(32, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(28, r).Value) & " " & CSng(.Dgv3(29, r).Value) & " " & 0 & " " & 10 & " " & """" & CStr(.Dgv3(32, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -357,11 +357,11 @@ Module JwModule2
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 22).Value))
                         End If
 
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(38, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(38, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(33, r).Value) & " " & CSng(.Dgv3(34, r).Value) & " " & 0 & " " & 10 & " " & CStr("""") & CStr(.Dgv3(37, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(33, r).Value) & " " & CSng(.Dgv3(34, r).Value) & " " & 0 & " " & 10 & " " & """" & CStr(.Dgv3(37, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -385,11 +385,11 @@ Module JwModule2
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 22).Value))
                         End If
 
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(44, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(44, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(39, r).Value) & " " & CSng(.Dgv3(40, r).Value) & " " & 0 & " " & 10 & " " & CStr("""") & CStr(.Dgv3(43, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(39, r).Value) & " " & CSng(.Dgv3(40, r).Value) & " " & 0 & " " & 10 & " " & """" & CStr(.Dgv3(43, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -411,11 +411,11 @@ Module JwModule2
                         Else
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 22).Value))
                         End If
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 21).Value) & ">")
                         r = 0
                         If Single.TryParse(.Dgv3(50, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(50, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(45, r).Value) & " " & CSng(.Dgv3(46, r).Value) & " " & 0 & " " & 10 & " " & CStr("""") & CStr(.Dgv3(49, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(45, r).Value) & " " & CSng(.Dgv3(46, r).Value) & " " & 0 & " " & 10 & " " & """" & CStr(.Dgv3(49, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -470,12 +470,12 @@ Module JwModule2
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 24).Value))
                         End If
 
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 23).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 23).Value) & ">")
 
                         r = 0
                         If Single.TryParse(.Dgv3(74, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(74, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(69, r).Value) & " " & CSng(.Dgv3(70, r).Value) & " " & CStr("""") & CStr(.Dgv3(73, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(69, r).Value) & " " & CSng(.Dgv3(70, r).Value) & " " & """" & CStr(.Dgv3(73, r).Value))
                                 r += 1
                             Loop
                         End If
@@ -647,12 +647,12 @@ Module JwModule2
 
                         If CStr(Form1.Dgv2(17, 97).Value) = "1" Then
                             myw.WriteLine("cn" & CSng(.Dgv2(17, 86).Value))
-                            myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 85).Value) & ">")
+                            myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 85).Value) & ">")
 
                             r = 0
                             If Single.TryParse(.Dgv3(50, 0).Value, temp) = True Then
                                 Do Until Single.TryParse(.Dgv3(50, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                    myw.WriteLine("ch " & CSng(.Dgv3(45, r).Value) & " " & CSng(.Dgv3(46, r).Value) & " " & CSng(.Dgv3(47, r).Value) & " " & CSng(.Dgv3(48, r).Value) & " " & CStr("""") & CStr(.Dgv3(49, r).Value))
+                                    myw.WriteLine("ch " & CSng(.Dgv3(45, r).Value) & " " & CSng(.Dgv3(46, r).Value) & " " & CSng(.Dgv3(47, r).Value) & " " & CSng(.Dgv3(48, r).Value) & " " & """" & CStr(.Dgv3(49, r).Value))
                                     r += 1
                                 Loop
                             End If
@@ -739,12 +739,12 @@ Module JwModule2
                         End If
 
                         myw.WriteLine("cn" & CSng(.Dgv2(17, 88).Value))
-                        myw.WriteLine("cn" & CStr("""") & "$<" & CStr(.Dgv2(17, 87).Value) & ">")
+                        myw.WriteLine("cn" & """" & "$<" & CStr(.Dgv2(17, 87).Value) & ">")
 
                         r = 0
                         If Single.TryParse(.Dgv3(57, 0).Value, temp) = True Then
                             Do Until Single.TryParse(.Dgv3(57, r).Value, temp) = False '更新終わり時の列がない場合にとる値
-                                myw.WriteLine("ch " & CSng(.Dgv3(52, r).Value) & " " & CSng(.Dgv3(53, r).Value) & " " & CStr("""") & CStr(.Dgv3(54, r).Value))
+                                myw.WriteLine("ch " & CSng(.Dgv3(52, r).Value) & " " & CSng(.Dgv3(53, r).Value) & " " & """" & CStr(.Dgv3(54, r).Value))
                                 r += 1
                             Loop
                         End If
