@@ -2,7 +2,7 @@ Public Class Form22
     Private Sub Form22_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             TextBox1.Text = Form1.ToolStripLabel1.Text
-        Catch enw As System.Exception
+        Catch ex As System.Exception
             System.Windows.Forms.MessageBox.Show("Form22Load")
         End Try
     End Sub
@@ -10,7 +10,7 @@ Public Class Form22
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Form1.TabControl1.SelectTab(0)
         Try
-            Dim messe As String
+            Dim filePath As String
             With Form1
                 ' An empty name closes the dialog without storing or saving anything.
                 If TextBox1.Text = "" Then
@@ -37,7 +37,7 @@ Public Class Form22
                 SaveFileDialog1.Filter = "テキスト(*.wri)|*.wri"
                 SaveFileDialog1.DefaultExt = "wri"
                 If SaveFileDialog1.ShowDialog() = DialogResult.OK Then
-                    messe = SaveFileDialog1.FileName
+                    filePath = SaveFileDialog1.FileName
                     owaru = True
                 Else '　キャンセルされたとき
                     ' Cancelling skips the Me.Close at the end, so this dialog stays open and
@@ -52,7 +52,7 @@ Public Class Form22
                 Try
                     ' Encoding.Default is the system ANSI code page, not UTF-8. False overwrites
                     ' an existing file.
-                    Stream = New System.IO.StreamWriter(messe, False, System.Text.Encoding.Default)
+                    Stream = New System.IO.StreamWriter(filePath, False, System.Text.Encoding.Default)
                 Catch ex As Exception
                     MessageBox.Show("保存ファイルオープンエラー: " & ex.Message)
                     ' Returning here also keeps the dialog open, with the name already stored in
@@ -125,7 +125,7 @@ Public Class Form22
 
                 Ongaku()
             End With
-        Catch enw As System.Exception
+        Catch ex As System.Exception
             MessageBox.Show("Form22B1")
         End Try
         Me.Close()

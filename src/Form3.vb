@@ -4,12 +4,11 @@ Public Class Form3
         Dim i As Integer = 0
         Try
             ListBox1.Items.Clear()
-            Dim buffer As Single, kensa As Boolean
+            Dim buffer As Single
             ' One entry per Dgv2 row keeps the list index equal to the row index; values that do
             ' not parse or lie outside 1 to under 15 show as blank.
             For i = 0 To Form1.Dgv2.RowCount - 1
-                kensa = Single.TryParse(Form1.Dgv2(6, i).Value, buffer)
-                If kensa = False Then
+                If Single.TryParse(Form1.Dgv2(6, i).Value, buffer) = False Then
                     ListBox1.Items.Add("")
                 ElseIf CSng(Form1.Dgv2(6, i).Value) >= 1 And CSng(Form1.Dgv2(6, i).Value) < 15 Then
                     ListBox1.Items.Add(Form1.Dgv2(6, i).Value)

@@ -6,9 +6,9 @@ Public Class Form30
     ''' </summary>
     Private Sub Form30_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
-            Dim dblNo As Single
+            Dim f As Single
             With Form1
-                If Single.TryParse(.Dgv1(16, 100).Value, dblNo) = False Then
+                If Single.TryParse(.Dgv1(16, 100).Value, f) = False Then
                     If CStr(.Dgv2(17, 61).Value) = "1" Then '西→東
                         RadioButton5.Checked = True  '西→東
                         .ToolStripLabel6.Text = "西→東"
@@ -36,7 +36,7 @@ Public Class Form30
                         .ToolStripLabel6.Text = "西→東"
                     End If
                 End If
-                If Single.TryParse(.Dgv1(17, 100).Value, dblNo) = False Then
+                If Single.TryParse(.Dgv1(17, 100).Value, f) = False Then
                     If CStr(.Dgv2(15, 2).Value) = "100" Then
                         RadioButton1.Checked = True
                         .ToolStripLabel5.Text = "1/" & CStr(.Dgv2(15, 2).Value)
@@ -83,7 +83,7 @@ Public Class Form30
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Try
-            Dim dblNo As Single
+            Dim f As Single
             owaru = False
             With Form1
                 If RadioButton1.Checked = True Then
@@ -97,7 +97,7 @@ Public Class Form30
                     .ToolStripLabel5.Text = "1/" & CStr(.Dgv1(17, 100).Value)
                 Else
                     ' When no scale button is checked, the stored scale is kept; only a missing one becomes 200.
-                    If Single.TryParse(CStr(.Dgv1(17, 100).Value), dblNo) = False Then .Dgv1(17, 100).Value = "200"
+                    If Single.TryParse(CStr(.Dgv1(17, 100).Value), f) = False Then .Dgv1(17, 100).Value = "200"
                     .ToolStripLabel5.Text = "1/" & CStr(.Dgv1(17, 100).Value)
                 End If
                 If RadioButton5.Checked = True Then
